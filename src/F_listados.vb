@@ -75,7 +75,7 @@ Public Class F_listados
         FiltrarUsuarios()
         ' The report definition chosen in Form1 is read before any printing. It supplies the
         ' title, the page settings and the formulas table that every printing routine reads.
-        LeerLista(Form1.Listados.Item(Form1.ListadoSeleccionado).FileName)
+        LeerLista(Form1.Listados(Form1.ListadoSeleccionado).FileName)
         Me.IncidenciasTableAdapter.Fill(Me.CH2DataSet.Incidencias)
         CheckedListBox1.Items.Clear()
         For i = 0 To IncidenciasBindingSource.Count - 1

@@ -16,7 +16,7 @@ Public Class F_prog_multiple_usr
         
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim datarow_usuario_actual As DataRowView = DirectCast(F_usuarios.UsuariosBindingSource.Current, DataRowView)
+        Dim datarow_usuario_actual As DataRowView = Actual()
 
         ' A user row still being added is skipped without any message.
         If datarow_usuario_actual.IsNew() Then
@@ -45,7 +45,7 @@ Public Class F_prog_multiple_usr
                 nbucle += 1
                 ' si la fecha en cuestión cumple el bucle grabar
                 If (nbucle <= Me.Numeric_Aplicar.Value) Then
-                    GrabarDiaCalendario(nid_usu, ndia, ntid_dia, nid_hor, nfestivo)
+                    GrabarDia(nid_usu, ndia, ntid_dia, nid_hor, nfestivo)
                     ndia = DateAdd(DateInterval.Day, 1, ndia)
                 Else
                     npasa += 1
@@ -64,11 +64,24 @@ Public Class F_prog_multiple_usr
             Loop
 
             Me.Cursor = System.Windows.Forms.Cursors.Default
-            ' Refresh the user form's calendar so the written days show.
-            F_usuarios.SeleccionarDiasCalendario()
+            ' Refresh the calendar so the written days show.
+            Refrescar()
         End If
      
     End Sub
 
 #End Region
+
+    ' The calendar that is programmed: the user's of F_usuarios here, a generic one in F_prog_multiple.
+    Protected Overridable Function Actual() As DataRowView
+        Return F_usuarios.UsuariosBindingSource.Current
+    End Function
+
+    Protected Overridable Sub GrabarDia(ByVal id, ByVal dia, ByVal tipo_dia, ByVal id_horario, ByVal vacaciones)
+        GrabarDiaCalendario(id, dia, tipo_dia, id_horario, vacaciones)
+    End Sub
+
+    Protected Overridable Sub Refrescar()
+        F_usuarios.SeleccionarDiasCalendario()
+    End Sub
 End Class

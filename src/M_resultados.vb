@@ -36,4 +36,16 @@ Partial Module M_resultados
         Return ""
     End Function
 
+    'Hora de inicio o final de una franja para el detalle: la real del marcaje si se ha pedido
+    'en los parámetros (IsHorasReales) y se conoce, si no la redondeada.
+    Private Function DFranjasInicio(ByVal franja As C_Franjas.Franja_) As String
+        If My.Settings.IsHorasReales AndAlso franja.InicioReal <> Nothing Then Return Format(franja.InicioReal, "HH:mm")
+        Return Format(franja.Inicio, "HH:mm")
+    End Function
+
+    Private Function DFranjasFinal(ByVal franja As C_Franjas.Franja_) As String
+        If My.Settings.IsHorasReales AndAlso franja.FinalReal <> Nothing Then Return Format(franja.FinalReal, "HH:mm")
+        Return Format(franja.Final, "HH:mm")
+    End Function
+
 End Module

@@ -38,7 +38,7 @@ Public Class Printer2n
         ''' <summary>
         ''' Each call appends one field. Call order sets the order of the header lines.
         ''' </summary>
-        Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align)
+        Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0)
             Dim i = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)
@@ -110,7 +110,7 @@ Public Class Printer2n
 
         ' Para los tipos de datos en los que no es necesario asimilarlos
         ' a un DataTable auxiliar
-        Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align, ByVal CalculaTotal, ByVal Formula_cierre, ByVal Visible)
+        Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0, Optional ByVal CalculaTotal = False, Optional ByVal Formula_cierre = "", Optional ByVal Visible = True)
             Dim i = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)

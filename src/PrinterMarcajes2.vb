@@ -36,8 +36,8 @@ Public Class PrinterMarcajes2
         Sub add_campo(ByVal db_name, _
                       ByVal header_name, _
                       ByVal width, _
-                      ByVal format, _
-                      ByVal Align)
+                      Optional ByVal format = "", _
+                      Optional ByVal Align = 0)
             Dim i = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)
@@ -97,12 +97,12 @@ Public Class PrinterMarcajes2
         Sub add_campo(ByVal db_name, _
                       ByVal header_name, _
                       ByVal width, _
-                      ByVal format, _
-                      ByVal Align, _
-                      ByVal CalculaTotal, _
-                      ByVal Formula, _
-                      ByVal Formula_cierre, _
-                      ByVal Visible)
+                      Optional ByVal format = "", _
+                      Optional ByVal Align = 0, _
+                      Optional ByVal CalculaTotal = False, _
+                      Optional ByVal Formula = "", _
+                      Optional ByVal Formula_cierre = "", _
+                      Optional ByVal Visible = True)
             Dim i = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)

@@ -63,7 +63,7 @@ Public Class PrinterProduccion
         ''' <summary>
         ''' Each call grows Campos by one, so fields print in the order they are added.
         ''' </summary>
-        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align)
+        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0)
             Dim n = 0
 
             If IsNothing(Campos) Then
@@ -116,8 +116,8 @@ Public Class PrinterProduccion
 
         Public Campos() As Campos_
 
-        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align, ByVal CalculaTotal, ByVal Formula, ByVal Formula_cierre,
-         ByVal Visible)
+        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0, Optional ByVal CalculaTotal = False, Optional ByVal Formula = "", Optional ByVal Formula_cierre = "",
+         Optional ByVal Visible = True)
             Dim n = 0
 
             If IsNothing(Campos) Then

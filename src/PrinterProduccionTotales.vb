@@ -35,7 +35,7 @@ Public Class PrinterProduccionTotales
         Public m_InicioCabecera As Integer
         Public m_Detalle As Integer
         Public m_FinalCabecera As Integer
-        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align)
+        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0)
             Dim c = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)
@@ -98,7 +98,7 @@ Public Class PrinterProduccionTotales
             Campos(c).Formula_Cierre = Formula_cierre
             Campos(c).Visible = Visible
         End Sub
-        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, ByVal format, ByVal Align, ByVal CalculaTotal, ByVal Formula_cierre, ByVal Visible)
+        Public Sub add_campo(ByVal db_name, ByVal header_name, ByVal width, Optional ByVal format = "", Optional ByVal Align = 0, Optional ByVal CalculaTotal = False, Optional ByVal Formula_cierre = "", Optional ByVal Visible = True)
             Dim c = 0
             If IsNothing(Campos) Then
                 ReDim Preserve Campos(0)
