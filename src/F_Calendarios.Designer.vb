@@ -79,6 +79,7 @@ Partial Class F_calendarios
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.CalendariosBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.Calendario_hasta = New System.Windows.Forms.DateTimePicker()
         Me.NombreTextBox = New System.Windows.Forms.TextBox()
@@ -524,6 +525,7 @@ Partial Class F_calendarios
         Me.CalendariosBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.CalendariosBindingNavigator.DeleteItem = Nothing
         Me.CalendariosBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.CalendariosBindingNavigatorSaveItem, Me.ToolStripButton1, Me.ToolStripSeparator1})
+        Me.CalendariosBindingNavigator.Items.Add(Me.ToolStripButton2)
         Me.CalendariosBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.CalendariosBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.CalendariosBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
@@ -626,6 +628,12 @@ Partial Class F_calendarios
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
         Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
+        '
+        'ToolStripButton2
+        '
+        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton2.Name = "ToolStripButton2"
+        Me.ToolStripButton2.Text = "Imprimir"
         '
         'ToolStripSeparator1
         '
@@ -777,6 +785,7 @@ Partial Class F_calendarios
     Friend WithEvents TipodiaBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents HorariosBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -253,7 +253,7 @@ Public Class F_calendarios
         End If
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         f_calendarios_printer.ShowDialog()
     End Sub
 

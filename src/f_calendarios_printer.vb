@@ -50,4 +50,49 @@ Public Class f_calendarios_printer
             Me.ListBox1.SetItemChecked(i, False)
         Next
     End Sub
+
+    ' Imprime los calendarios marcados en el periodo: cada calendario y debajo sus días.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim Calendarios As New DataTable
+        Calendarios.Columns.Add("id", GetType(Integer))
+        Calendarios.Columns.Add("nombre", GetType(String))
+        Me.CH2DataSet.Temp_calendario.Clear()
+        For Each i In ListBox1.CheckedIndices
+            Calendarios.Rows.Add(Calen(i).id, Calen(i).nombre)
+            SeleccionarDiasCalendario(Calen(i).id, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date, Me.CH2DataSet.Temp_calendario)
+        Next
+        If Calendarios.Rows.Count = 0 Then
+            MsgBox("No hay calendarios seleccionados.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
+        Dim printer2n As New Printer2n
+        printer2n.Fecha_desde = DateTimePicker1.Value.Date
+        printer2n.Fecha_hasta = DateTimePicker2.Value.Date
+        printer2n.pageSettings = Form1.pageSettings
+        printer2n.printerSettings = Form1.printerSettings
+        printer2n.TituloFormulario = "Documento a imprimir en " + printer2n.printerSettings.PrinterName
+        printer2n.Titulo = "CALENDARIOS (" + Format(DateTimePicker1.Value.Date, "dd/MM/yy") + " - " + Format(DateTimePicker2.Value.Date, "dd/MM/yy") + ")"
+        printer2n.m_Titulo = 100
+
+        printer2n.Maestro.DataTableRef = Calendarios
+        printer2n.Maestro.add_campo("nombre", "Calendario", 100)
+        printer2n.Maestro.NombreCampoRelacionMaestro = "id"
+        printer2n.Maestro.NombreCampoRelacionDetalle = "id_calendario"
+        printer2n.Maestro.RegistroPorPagina = CheckBox1.Checked
+
+        printer2n.Detalle.DataTableRef = Me.CH2DataSet.Temp_calendario
+        printer2n.Detalle.Sort = "fecha"
+        printer2n.Detalle.add_campo("dia", "T", 20)
+        printer2n.Detalle.add_campo("fecha", "Fecha", 58, "date")
+        printer2n.Detalle.add_campo("tipo_dia", "Tipo", 100, Me.CH2DataSet.tipo_dia, "Descripcion", "id", False, "", True)
+        printer2n.Detalle.add_campo("id_horario", "Horario", 150, Me.CH2DataSet.Horarios, "Nombre", "id", False, "", True)
+        printer2n.Detalle.add_campo("vacaciones", "Vacaciones", 60, "boolean")
+
+        printer2n.Maestro.m_FinalCabecera = 40
+        Dim str As Object = printer2n.VisualizarDocumento
+        If str > "" Then
+            MsgBox(str, MsgBoxStyle.Critical)
+        End If
+    End Sub
 End Class
