@@ -417,8 +417,7 @@ Public Class F_editar_listados
         Else
             Dim SaveFileDialog1 As New SaveFileDialog
 
-            ' Unlike the menu save, this dialog starts in the application folder.
-            SaveFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath
+            SaveFileDialog1.InitialDirectory = My.Settings.Carpeta_Datos
             SaveFileDialog1.Filter = "Lst files (*.lsp)|*.lsp"
             SaveFileDialog1.FilterIndex = 1
             If SaveFileDialog1.ShowDialog() = DialogResult.OK Then

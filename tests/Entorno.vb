@@ -1,0 +1,56 @@
+Imports System.Reflection
+
+''' <summary>
+''' What the tests share: a fresh data folder holding a CH3.mdb made from src/CH3.sql, opened by the
+''' program's own Provider, and answers to the message boxes and dialogs that a job shows.
+''' </summary>
+Module Entorno
+
+    Public Function NuevaCarpeta(Optional ByVal ConBaseDeDatos As Boolean = True) As String
+        Dim Carpeta = IO.Path.Combine(IO.Path.GetTempPath(), "ch-" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(Carpeta)
+        If ConBaseDeDatos Then
+            Dim Esquema = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "src", "CH3.sql")
+            Dim Sqlite = Process.Start(New ProcessStartInfo("sqlite3", IO.Path.Combine(Carpeta, "CH3.mdb")) With {.UseShellExecute = False, .RedirectStandardInput = True})
+            Sqlite.StandardInput.Write(IO.File.ReadAllText(Esquema))
+            Sqlite.StandardInput.Close()
+            Sqlite.WaitForExit()
+        End If
+        ControlHorarioNet.My.MySettings.Default.Carpeta_Datos = Carpeta
+        Return Carpeta
+    End Function
+
+    ''' <summary>
+    ''' Runs Accion answering each message box with Respuesta and handing any other modal form to
+    ''' Dialogo; returns the texts of the message boxes in the order they were shown.
+    ''' </summary>
+    Public Function Mensajes(ByVal Accion As Action, Optional ByVal Respuesta As DialogResult = DialogResult.OK, Optional ByVal Dialogo As Action(Of Form) = Nothing) As List(Of String)
+        Dim Textos As New List(Of String)
+        Dim Atendidos As New List(Of Form)
+        Dim Reloj As New Timer With {.Interval = 50}
+        AddHandler Reloj.Tick,
+            Sub()
+                For Each Formulario In Application.OpenForms.Cast(Of Form).ToList
+                    If Formulario.Modal AndAlso Formulario.Visible AndAlso Not Atendidos.Contains(Formulario) Then
+                        Atendidos.Add(Formulario)
+                        Dim Texto = Formulario.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        If Texto IsNot Nothing Then
+                            Textos.Add(Texto.GetValue(Formulario))
+                            Formulario.DialogResult = Respuesta
+                        ElseIf Dialogo IsNot Nothing Then
+                            Dialogo(Formulario)
+                        End If
+                    End If
+                Next
+                Atendidos.RemoveAll(Function(f) Not f.Visible)
+            End Sub
+        Reloj.Start()
+        Try
+            Accion()
+        Finally
+            Reloj.Dispose()
+        End Try
+        Return Textos
+    End Function
+
+End Module
