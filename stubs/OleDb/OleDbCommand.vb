@@ -55,7 +55,9 @@ Namespace Global.System.Data.OleDb
 
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
             Dim Lector = Comando().ExecuteReader(behavior)
-            Connection.Lectores.Add(Lector)
+            ' The connection keeps the readers still open, to close them with itself.
+            Connection.Lectores.RemoveAll(Function(r) If(TryCast(r.Target, DbDataReader)?.IsClosed, True))
+            Connection.Lectores.Add(New WeakReference(Lector))
             Return Lector
         End Function
 

@@ -9,7 +9,8 @@ Namespace Global.System.Data.OleDb
         Inherits DbConnection
 
         Friend Sqlite As SqliteConnection
-        Friend ReadOnly Lectores As New List(Of DbDataReader)
+        ' Weak, so that readers the code drops can still be collected.
+        Friend ReadOnly Lectores As New List(Of WeakReference)
 
         Public Sub New()
         End Sub
@@ -39,8 +40,9 @@ Namespace Global.System.Data.OleDb
 
         ' Readers the code left open are closed with their connection.
         Public Overrides Sub Close()
-            For Each Lector In Lectores
-                Lector.Close()
+            For Each Referencia In Lectores
+                Dim Lector = TryCast(Referencia.Target, DbDataReader)
+                If Lector IsNot Nothing Then Lector.Close()
             Next
             Lectores.Clear()
             If Sqlite IsNot Nothing Then Sqlite.Dispose()
