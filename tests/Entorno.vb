@@ -16,7 +16,12 @@ Module Entorno
             Sqlite.StandardInput.Close()
             Sqlite.WaitForExit()
         End If
+        ' Settings back to their defaults (Mono's Reset keeps the saved values).
+        For Each Ajuste As Configuration.SettingsProperty In ControlHorarioNet.My.MySettings.Default.Properties
+            If Ajuste.DefaultValue IsNot Nothing Then ControlHorarioNet.My.MySettings.Default(Ajuste.Name) = Convert.ChangeType(Ajuste.DefaultValue, Ajuste.PropertyType, Globalization.CultureInfo.InvariantCulture)
+        Next
         ControlHorarioNet.My.MySettings.Default.Carpeta_Datos = Carpeta
+        If ConBaseDeDatos Then Provider.IniciarProveedor()
         Return Carpeta
     End Function
 
@@ -38,7 +43,8 @@ Module Entorno
                             Textos.Add(Texto.GetValue(Formulario))
                             Formulario.DialogResult = Respuesta
                         ElseIf Dialogo IsNot Nothing Then
-                            Dialogo(Formulario)
+                            ' Posted, so that the timer can answer the message boxes the dialog shows.
+                            Formulario.BeginInvoke(Dialogo, Formulario)
                         End If
                     End If
                 Next
