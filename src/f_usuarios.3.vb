@@ -131,6 +131,9 @@ Partial Public Class F_usuarios
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.CategoriasTableAdapter.Fill(Me.CH2DataSet.Categorias)
+        ' Hands the binding context on to the record fields, which InitializeComponent binds before
+        ' their panel is placed, so that their bindings start.
+        Me.GroupBox3.BindingContext = Me.BindingContext
 
         Select Case 0
             Case 0
@@ -157,6 +160,8 @@ Partial Public Class F_usuarios
         Temp_resultadosDataGridView.Columns.Item("Estado").DataPropertyName = "Estado"
         Temp_resultadosDataGridView.Columns.Item("Estado").Width = 100
         ToolStripComboBox1.SelectedIndex = 0
+        ' The search box is given its designed width, so that it can be clicked and typed in.
+        ToolStripTextBox1.TextBox.Width = 100
         ' A stored date outside the picker's allowed range throws. In that case every range falls
         ' back to today.
         Try
@@ -178,7 +183,7 @@ Partial Public Class F_usuarios
         End Try
 
         Me.DateTimePicker1.Value = Now
-        UsuariosBindingSource.Sort = "Nombre_completo"
+        UsuariosBindingSource.Sort = "nombre_completo"
         Me.DateTimeMarcaje.Value = Now
         Me.ComboBox3.SelectedIndex = 0
         Dim contador
