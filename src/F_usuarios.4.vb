@@ -478,8 +478,8 @@ Partial Public Class F_usuarios
 
         If rowview.IsNew Then e.Cancel = True
 
-        ' Unchecking an active card needs an end date. After confirmation, the end date and the
-        ' inactive flag are set in the grid.
+        ' Unchecking an active card needs an end date. After confirmation, the end date is set in
+        ' the grid and the click itself unticks the card.
         If Me.Temp_TarjetasDataGridView.Columns(e.ColumnIndex).Name = "DG1_activa" Then
             If Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells("DG1_activa").Value = True Then
                 Dim tarjeta As Object
@@ -503,7 +503,6 @@ Partial Public Class F_usuarios
                     Else
                         ' Storing .Date drops any time part of the end date.
                         Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells("DG1_fecha_hasta").Value = fecha2.Date
-                        Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells("DG1_activa").Value = False
                     End If
                 End If
             End If
