@@ -469,7 +469,7 @@ Partial Public Class F_usuarios
         CH2DataSet.Temp_marcajes.Columns("Id").DefaultValue = 0
         CH2DataSet.Temp_marcajes.Columns("FechaHora").DefaultValue = DateTimeMarcaje.Value
         CH2DataSet.Temp_marcajes.Columns("Numero_Terminal").DefaultValue = 0
-        CH2DataSet.Temp_marcajes.Columns("Codigo_incidencia").DefaultValue = ComboBox4.SelectedIndex
+        CH2DataSet.Temp_marcajes.Columns("Codigo_incidencia").DefaultValue = ComboBox4.SelectedValue
         CH2DataSet.Temp_marcajes.Columns("Entrada_salida").DefaultValue = ComboBox3.SelectedIndex
         CH2DataSet.Temp_marcajes.Columns("Tarjeta").DefaultValue = 0
         CH2DataSet.Temp_marcajes.Columns("Subcodigo").DefaultValue = Val(TextBox1.Text)
@@ -478,13 +478,12 @@ Partial Public Class F_usuarios
         CH2DataSet.Temp_marcajes.Columns("Habilitado").DefaultValue = True
         CH2DataSet.Temp_marcajes.Columns("Id_usuario").DefaultValue = id_usuario_
 
-        ' AddNew builds the row from the column defaults above. EndEdit commits it to the table,
-        ' so Current below is that new row.
-        TempmarcajesBindingSource.AddNew()
-        TempmarcajesBindingSource.EndEdit()
+        ' AddNew builds the row from the column defaults above. EndEdit commits it to the table;
+        ' the row saved is the one AddNew returned, wherever the grid leaves Current.
+        Dim Fila_marcaje As DataRowView = TempmarcajesBindingSource.AddNew()
+        Fila_marcaje.EndEdit()
 
         Dim Errores As Object = 0
-        Dim Fila_marcaje As DataRowView = TempmarcajesBindingSource.Current
         GrabarMarcaje( _
                        Fila_marcaje.Item("id"), Fila_marcaje.Item("FechaHora"), Fila_marcaje.Item( _
                       "Numero_Terminal"), Fila_marcaje.Item("Codigo_Incidencia"), Fila_marcaje.Item( _

@@ -1379,7 +1379,7 @@ Partial Class F_usuarios
         'IncidenciasBindingSource1
         '
         Me.IncidenciasBindingSource1.DataMember = "Incidencias"
-        Me.IncidenciasBindingSource1.DataSource = Me.CH2DataSetBindingSource
+        Me.IncidenciasBindingSource1.DataSource = Me.CH2DataSet
         '
         'CH2DataSetBindingSource
         '

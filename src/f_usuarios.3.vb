@@ -131,9 +131,10 @@ Partial Public Class F_usuarios
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.CategoriasTableAdapter.Fill(Me.CH2DataSet.Categorias)
-        ' Hands the binding context on to the record fields, which InitializeComponent binds before
-        ' their panel is placed, so that their bindings start.
+        ' Hands the binding context on to the record fields and the tabs, which InitializeComponent
+        ' binds before their panels are placed, so that their bindings start.
         Me.GroupBox3.BindingContext = Me.BindingContext
+        Me.TabControl1.BindingContext = Me.BindingContext
 
         Select Case 0
             Case 0
@@ -186,6 +187,7 @@ Partial Public Class F_usuarios
         UsuariosBindingSource.Sort = "nombre_completo"
         Me.DateTimeMarcaje.Value = Now
         Me.ComboBox3.SelectedIndex = 0
+        Me.ComboBox4.SelectedIndex = 0
         Dim contador
         ComboBox1.Items.Add("")
         If IsNothing(Form1.Listados) = False Then
