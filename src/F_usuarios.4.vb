@@ -7,9 +7,9 @@ Partial Public Class F_usuarios
 
     ''' <summary>
     ''' Saves the current calendar row when it has been modified, using the user and the day
-    ''' selected in the binding sources.
+    ''' selected in the binding sources. Also on RowLeave, as Mono raises no RowValidated.
     ''' </summary>
-    Private Sub DataGridView1_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowValidated
+    Private Sub DataGridView1_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowValidated, DataGridView1.RowLeave
 
 
         Dim rowview1 As DataRowView
@@ -154,7 +154,7 @@ Partial Public Class F_usuarios
 
 
     End Sub
-    Private Sub DataGridView2_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowValidated
+    Private Sub DataGridView2_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.RowValidated, DataGridView2.RowLeave
         'El evento RowValidated salta cuando se cambia de fila o sale de la grid
 
         Dim rowview As DataRowView
