@@ -178,6 +178,7 @@ Public Class UsuariosTests
                 Programacion.Button4.PerformClick()
                 Programacion.Button1.PerformClick()
             End Sub)
+        MyProject.Forms.F_prog_multiple_usr = Nothing
         Assert.Equal({"¿Desea aplicar la programación múltiple al calendario?"}, Textos)
         ' Two days applied, one skipped, two applied; the calendar tab shows them.
         Assert.Equal("P P G P P", String.Join(" ", Ficha.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tipo_calendario").Value)))
@@ -211,7 +212,8 @@ Public Class UsuariosTests
         Escribir(Rejilla, 0, "SubCodigo", "12", "habilitado")
         Rejilla.CurrentCell = Rejilla.Rows(1).Cells("SubCodigo")
         Assert.Equal(12L, Valor("SELECT subcodigo FROM marcajes WHERE entrada_salida = 0"))
-        Assert.Equal({"¿Desea eliminar este registro?"}, Mensajes(Sub() Llamar(Rejilla, "ProcessDeleteKey", Keys.Delete), Respuesta:=DialogResult.Yes))
+        ' What the grid raises on the Del key (Mono's grid raises nothing and only drops the row).
+        Assert.Equal({"¿Desea eliminar este registro?"}, Mensajes(Sub() Llamar(Rejilla, "OnUserDeletingRow", New DataGridViewRowCancelEventArgs(Rejilla.Rows(1))), Respuesta:=DialogResult.Yes))
         Assert.Equal(0L, Valor("SELECT count(*) FROM marcajes WHERE entrada_salida = 1"))
         Assert.Equal(1L, Valor("SELECT count(*) FROM marcajes"))
         Cerrar(Ficha)
