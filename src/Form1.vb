@@ -279,7 +279,8 @@ Public Class Form1
     End Sub
 
     Private Sub SalirToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
-        End
+        ' Closing the main form ends the program through its shutdown, which saves the settings.
+        Me.Close()
     End Sub
 
     Private Sub AcercaDeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeToolStripMenuItem.Click

@@ -32,12 +32,14 @@ Module Entorno
     Public Function Mensajes(ByVal Accion As Action, Optional ByVal Respuesta As DialogResult = DialogResult.OK, Optional ByVal Dialogo As Action(Of Form) = Nothing) As List(Of String)
         Dim Textos As New List(Of String)
         Dim Atendidos As New List(Of Form)
+        Dim Dialogos As New List(Of Form)
         Dim Reloj As New Timer With {.Interval = 50}
         AddHandler Reloj.Tick,
             Sub()
                 For Each Formulario In Application.OpenForms.Cast(Of Form).ToList
                     If Formulario.Modal AndAlso Formulario.Visible AndAlso Not Atendidos.Contains(Formulario) Then
                         Atendidos.Add(Formulario)
+                        Dialogos.Add(Formulario)
                         Dim Texto = Formulario.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                         If Texto IsNot Nothing Then
                             Textos.Add(Texto.GetValue(Formulario))
@@ -55,6 +57,8 @@ Module Entorno
             Accion()
         Finally
             Reloj.Dispose()
+            ' Disposed here, since Mono fails when it finalizes a hidden dialog that has an owner.
+            Dialogos.ForEach(Sub(f) f.Dispose())
         End Try
         Return Textos
     End Function

@@ -95,4 +95,42 @@ Public Class PrincipalTests
         Principal.Close()
     End Sub
 
+    <Fact>
+    Public Sub LaNuevaCarpetaDeDatosSeUsaAlReiniciar()
+        Dim Otra = IO.Path.Combine(NuevaCarpeta(), "otra")
+        IO.Directory.CreateDirectory(Otra)
+        Dim Principal = Arrancar()
+        Dim Textos = Mensajes(Sub() Principal.DatosToolStripMenuItem.PerformClick(), Dialogo:=
+            Sub(Formulario)
+                Dim Configuracion As F_configuracion = Formulario
+                Configuracion.TextBox1.Text = Otra
+                Configuracion.Button2.PerformClick()
+            End Sub)
+        Assert.Equal({"La nueva carpeta de datos se usará al reiniciar el programa."}, Textos)
+        Principal.Close()
+        MySettings.Default.Reload()
+        Assert.Equal(Otra, MySettings.Default.Carpeta_Datos)
+        Assert.Single(Mensajes(Sub() Principal = Arrancar()))
+        Assert.False(Principal.ArchivoToolStripMenuItem.Enabled)
+        Principal.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LaOrientacionDeLaPaginaSeGuardaAlAceptar()
+        NuevaCarpeta()
+        Dim Principal = Arrancar()
+        Principal.pageSettings.Landscape = True
+        Mensajes(Sub() Principal.ConfigurarImpresoraToolStripMenuItem.PerformClick(), Dialogo:=Sub(Pagina) Pagina.DialogResult = DialogResult.OK)
+        Assert.True(MySettings.Default.Pagina)
+        Principal.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalirCierraElProgramaSinTerminarElProceso()
+        NuevaCarpeta()
+        Dim Principal = Arrancar()
+        Principal.SalirToolStripMenuItem.PerformClick()
+        Assert.True(Principal.IsDisposed)
+    End Sub
+
 End Class
