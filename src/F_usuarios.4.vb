@@ -281,7 +281,7 @@ Partial Public Class F_usuarios
 
             ' The sort is set before Find, because Find returns a position in the sorted view, and
             ' that position is the one assigned to Position.
-            Me.UsuariosBindingSource.Sort = "Nombre_completo"
+            Me.UsuariosBindingSource.Sort = "nombre_completo"
 
             fila = Me.UsuariosBindingSource.Find("id", rowUser.Item("id"))
             ' Find returns -1 when the id is not in the view, and the position is then left

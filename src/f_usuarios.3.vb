@@ -178,7 +178,7 @@ Partial Public Class F_usuarios
         End Try
 
         Me.DateTimePicker1.Value = Now
-        UsuariosBindingSource.Sort = "Nombre_completo"
+        UsuariosBindingSource.Sort = "nombre_completo"
         Me.DateTimeMarcaje.Value = Now
         Me.ComboBox3.SelectedIndex = 0
         Dim contador
