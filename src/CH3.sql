@@ -208,7 +208,7 @@ INSERT INTO Palabras_reservadas (Nombre, Descripcion, tipo) VALUES
     ('PRECIOB', 'Precio B de la categoría del usuario', 1),
     ('PRECIOC', 'Precio C de la categoría del usuario', 1),
     ('PRECIOD', 'Precio D de la categoría del usuario', 1),
-    ('HT', 'Minutos trabajados', 1),
+    ('HT', 'Minutos de la jornada del horario', 1),
     ('HN', 'Minutos normales', 1),
     ('HX', 'Minutos extra', 1),
     ('HND', 'Minutos normales diurnos', 1),

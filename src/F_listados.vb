@@ -125,8 +125,8 @@ Public Class F_listados
                 MsgBox("No hay tareas seleccionadas.", vbExclamation)
                 Exit Sub
             End If
-            Button1.Enabled = True
-            Me.Cursor = Cursors.Default
+            Button1.Enabled = False
+            Me.Cursor = Cursors.WaitCursor
             ImprimirResultadosProduccion()
             Button1.Enabled = True
             Me.Cursor = Cursors.Default
@@ -389,9 +389,7 @@ Public Class F_listados
                     Case Else
                         tipo = "text_numerico"
                 End Select
-                ' Here the width is fixed at 50. The other listings take it from the
-                ' ListadosColumnas setting.
-                printer2n.Detalle.add_campo(NombreCampo, NombreCampo, 50, tipo, 0, True, TabFormulas.Rows(i)("formula_cierre"), TabFormulas.Rows(i)("visible"))
+                printer2n.Detalle.add_campo(NombreCampo, NombreCampo, Val(My.Settings.ListadosColumnas), tipo, 0, True, TabFormulas.Rows(i)("formula_cierre"), TabFormulas.Rows(i)("visible"))
             End If
         Next
 
@@ -405,8 +403,7 @@ Public Class F_listados
     End Sub
 
     ''' <summary>
-    ''' Same steps as ImprimirResultados, except that ImprimirDetalles is False and the formula
-    ''' column width comes from the ListadosColumnas setting.
+    ''' Same steps as ImprimirResultados, except that ImprimirDetalles is False.
     ''' </summary>
     Private Sub ImprimirResultadosCierre()
         Dim tabIncidencias As New DataTable

@@ -1710,8 +1710,8 @@ Partial Class F_usuarios
         '
         'Temp_resultados_detalleBindingSource
         '
-        Me.Temp_resultados_detalleBindingSource.DataMember = "temp_resultados_Temp_resultados_detalle"
         Me.Temp_resultados_detalleBindingSource.DataSource = Me.Temp_resultadosBindingSource
+        Me.Temp_resultados_detalleBindingSource.DataMember = "temp_resultados_Temp_resultados_detalle"
         '
         'Panel5
         '
