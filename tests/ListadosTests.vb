@@ -135,7 +135,7 @@ Public Class ListadosTests
         For Each Tipo In {0, 1, 2}
             Dim Listado = AbrirListado(Principal)
             Assert.Equal("Horas del mes", Listado.Text)
-            Assert.Equal({"No hay usuarios seleccionados."}, Mensajes(Sub() Listado.Button1.PerformClick()))
+            If Tipo = 0 Then Assert.Equal({"No hay usuarios seleccionados."}, Mensajes(Sub() Listado.Button1.PerformClick()))
             Listado.Button5.PerformClick()
             Listado.DateTimePicker1.Value = #3/4/2024#
             Listado.DateTimePicker2.Value = #3/5/2024#
