@@ -213,7 +213,8 @@ Public Class F_calendarios
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Temp_calendarioDataGridView_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Temp_calendarioDataGridView.RowValidated
+    ' Mono never raises RowValidated; there CellEndEdit comes after the edited row is committed.
+    Private Sub Temp_calendarioDataGridView_RowValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Temp_calendarioDataGridView.RowValidated, Temp_calendarioDataGridView.CellEndEdit
         Dim View As DataRowView = Temp_calendarioBindingSource.Current
         If View.Row.RowState = DataRowState.Modified Then
             Dim ViewCalendario As DataRowView = CalendariosBindingSource.Current

@@ -127,7 +127,7 @@ Partial Class F_prog_multiple_usr
         'TipodiaBindingSource
         '
         Me.TipodiaBindingSource.DataMember = "tipo_dia"
-        Me.TipodiaBindingSource.DataSource = Me.CH2DataSetBindingSource
+        Me.TipodiaBindingSource.DataSource = Me.CH2DataSet
         '
         'CH2DataSetBindingSource
         '
@@ -179,7 +179,7 @@ Partial Class F_prog_multiple_usr
         'HorariosBindingSource
         '
         Me.HorariosBindingSource.DataMember = "Horarios"
-        Me.HorariosBindingSource.DataSource = Me.CH2DataSetBindingSource
+        Me.HorariosBindingSource.DataSource = Me.CH2DataSet
         '
         'Fecha_Desde
         '
