@@ -37,6 +37,11 @@ Namespace CH2DataSetTableAdapters
                 Adaptador.SelectCommand.Parameters.AddWithValue("?", Valor)
             Next
             If ClearBeforeFill Then Tabla.Clear()
+            ' New rows count down from -1, so the id read back after an insert never meets another new row's.
+            For Each Clave In Tabla.PrimaryKey.Where(Function(c) c.AutoIncrement)
+                Clave.AutoIncrementSeed = -1
+                Clave.AutoIncrementStep = -1
+            Next
             Return Adaptador.Fill(Tabla)
         End Function
 

@@ -34,7 +34,7 @@ Public Class F_formulas
         ' would read from the path set in the designer.
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.formulas)
-        Me.FormulasBindingSource.Sort = "Nombre_hora"
+        Me.FormulasBindingSource.Sort = "nombre_hora"
         Me.Label2.Text = ""
     End Sub
 

@@ -32,7 +32,7 @@ Public Class F_usuarios_sistema
         Me.Tipo_usuariosTableAdapter.Fill(Me.CH2DataSet.Tipo_Usuarios)
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.Usuarios_sistema)
-        Me.Usuarios_sistemaBindingSource.Sort = "Nombre"
+        Me.Usuarios_sistemaBindingSource.Sort = "nombre"
 
 
     End Sub

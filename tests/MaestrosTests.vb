@@ -29,6 +29,14 @@ Public Class MaestrosTests
         If Fallo IsNot Nothing Then Throw New Exception("En el diálogo", Fallo)
     End Function
 
+    ' The pages the preview draws for a document.
+    Private Function Paginar(ByVal Documento As Drawing.Printing.PrintDocument) As Integer
+        Dim Previa As New Drawing.Printing.PreviewPrintController
+        Documento.PrintController = Previa
+        Documento.Print()
+        Return Previa.GetPreviewPageInfo.Length
+    End Function
+
     Private Sub Pulsar(ByVal Etiqueta As Control)
         Etiqueta.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Etiqueta, {EventArgs.Empty})
     End Sub
@@ -52,6 +60,17 @@ Public Class MaestrosTests
         Formulario.BindingNavigatorAddNewItem.PerformClick()
         NuevoHorario = Formulario.HorariosBindingSource.Current("id")
         Cerrar(Formulario)
+    End Function
+
+    ' A user of the group and category given, straight into the database.
+    Private Function NuevoUsuario(ByVal Grupo As Integer, ByVal Categoria As Integer) As CH2DataSet.UsuariosRow
+        Dim Tabla As New CH2DataSet.UsuariosDataTable
+        NuevoUsuario = Tabla.NewUsuariosRow
+        NuevoUsuario.nombre_completo = "Pérez, Ana"
+        NuevoUsuario.id_grupo = Grupo
+        NuevoUsuario.id_categoria = Categoria
+        Tabla.AddUsuariosRow(NuevoUsuario)
+        Call New CH2DataSetTableAdapters.UsuariosTableAdapter().Update(Tabla)
     End Function
 
     ' The program started and Calendarios opened from its label in the main window, with a new calendar.
@@ -230,6 +249,7 @@ Public Class MaestrosTests
                 Impresion.Close()
             End Sub)
         Dim Vista = Application.OpenForms.OfType(Of PrintPreviewDialog).Single
+        Assert.Equal(1, Paginar(Vista.Document))
         Vista.Close()
         Assert.Equal({Id}, Temporales(Impresos).Select(Function(d) d.id_calendario).Distinct)
         Assert.Equal({#3/2/2026#, #3/3/2026#, #3/4/2026#, #3/5/2026#, #3/6/2026#}, Temporales(Impresos).Select(Function(d) d.fecha))
@@ -237,6 +257,153 @@ Public Class MaestrosTests
         Assert.Equal({0, 1, 0, 2, 0}, Temporales(Impresos).Select(Function(d) d.tipo_dia))
         Assert.Equal({False, False, False, True, False}, Temporales(Impresos).Select(Function(d) CBool(d.vacaciones)))
         Cerrar(Calendarios)
+    End Sub
+
+    <Fact>
+    Public Sub GrupoNuevoSeGuarda_YConUsuariosNoSeElimina()
+        NuevaCarpeta()
+        Dim Grupos = MyProject.Forms.F_Grupos
+        Grupos.Show()
+        Assert.False(Grupos.Boton_eliminar.Visible)
+        Assert.False(Grupos.NombreTextBox.Enabled)
+        Grupos.BindingNavigatorAddNewItem.PerformClick()
+        Grupos.BindingNavigatorMoveLastItem.PerformClick()
+        Escribir(Grupos.NombreTextBox, "Noche")
+        Grupos.Boton_Guardar.PerformClick()
+        Dim Guardado = Leer(Of CH2DataSet.GruposDataTable)(New CH2DataSetTableAdapters.GruposTableAdapter).Rows.Cast(Of CH2DataSet.GruposRow).Single(Function(g) g.Nombre = "Noche")
+        Assert.Equal(1, Guardado.id_calendario)
+        NuevoUsuario(Guardado.id, 0)
+        Dim Textos = Mensajes(Sub() Grupos.Boton_eliminar.PerformClick(), DialogResult.Yes)
+        Assert.Equal({"¿Desea eliminar este registro?", "Este grupo no se puede eliminar, está asignado a uno/varios usuarios."}, Textos)
+        Assert.NotNull(Leer(Of CH2DataSet.GruposDataTable)(New CH2DataSetTableAdapters.GruposTableAdapter).FindByid(Guardado.id))
+        Cerrar(Grupos)
+    End Sub
+
+    <Fact>
+    Public Sub CategoriaNuevaSeGuarda_YConUsuariosNoSeElimina()
+        NuevaCarpeta()
+        Dim Categorias = MyProject.Forms.F_categorias
+        Categorias.Show()
+        Categorias.BindingNavigatorAddNewItem.PerformClick()
+        Escribir(Categorias.NombreTextBox, "Oficial")
+        ' Under Mono the navigator's Agregar nuevo stays on the current record: the user moves to the new one.
+        Categorias.BindingNavigatorAddNewItem.PerformClick()
+        Categorias.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal("Categoría sin nombre", Categorias.NombreTextBox.Text)
+        Escribir(Categorias.PrecioATextBox, "12,5")
+        Assert.Empty(Mensajes(Sub() Categorias.ToolStripButton1.PerformClick()))
+        Dim Guardadas = Leer(Of CH2DataSet.CategoriasDataTable)(New CH2DataSetTableAdapters.CategoriasTableAdapter).Rows.Cast(Of CH2DataSet.CategoriasRow)
+        Assert.Equal({"Oficial", "Categoría sin nombre"}, Guardadas.Select(Function(c) c.Nombre))
+        Dim Guardada = Guardadas.Last
+        Assert.Equal({12.5F, 0F}, {Guardada.precioA, Guardada.precioD})
+        NuevoUsuario(1, Guardada.id)
+        Dim Textos = Mensajes(Sub() Categorias.Boton_eliminar.PerformClick(), DialogResult.Yes)
+        Assert.Equal({"¿Desea eliminar este registro?", "Este registro no se puede eliminar, está relacionado a uno/varios usuarios."}, Textos)
+        Assert.Equal(2, Leer(Of CH2DataSet.CategoriasDataTable)(New CH2DataSetTableAdapters.CategoriasTableAdapter).Count)
+        Cerrar(Categorias)
+    End Sub
+
+    <Fact>
+    Public Sub IncidenciaEditadaSeGuardaAlMomento_YLasDeSistemaNoSeEditan()
+        NuevaCarpeta()
+        Dim Incidencias = MyProject.Forms.F_incidencias_ch
+        Incidencias.Show()
+        Dim Rejilla = Incidencias.IncidenciasDataGridView
+        Rejilla.CurrentCell = Rejilla.Rows(1).Cells(Incidencias.DataGridViewTextBoxColumn2.Index)
+        Rejilla.BeginEdit(False)
+        Rejilla.EditingControl.Text = "Médico"
+        Rejilla.CurrentCell = Rejilla.Rows(2).Cells(Incidencias.DataGridViewTextBoxColumn2.Index)
+        Dim Guardadas = Leer(Of CH2DataSet.IncidenciasDataTable)(New CH2DataSetTableAdapters.IncidenciasTableAdapter)
+        Assert.Equal("Médico", Guardadas.FindBycodigo(1).descripcion)
+        Dim Bloqueadas = Rejilla.Rows.Cast(Of DataGridViewRow).Where(Function(f) f.Cells(0).FormattedValue IsNot Nothing AndAlso f.ReadOnly)
+        Assert.Equal({"13", "14", "15", "16"}, Bloqueadas.Select(Function(f) f.Cells(Incidencias.DGcodigo.Index).Value.ToString))
+        Incidencias.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FormulaNuevaSeValidaYSeGuardaConSuId()
+        NuevaCarpeta()
+        Dim Formulas = MyProject.Forms.F_formulas
+        Formulas.Show()
+        Formulas.BindingNavigatorAddNewItem.PerformClick()
+        Escribir(Formulas.Nombre_horaTextBox, "EXTRA")
+        Escribir(Formulas.FormulaTextBox, "HX * 2")
+        Assert.Equal({"OK, la fórmula es correcta."}, Mensajes(Sub() Formulas.Button1.PerformClick()))
+        Formulas.FormulasBindingNavigatorSaveItem.PerformClick()
+        Dim Guardada = Leer(Of CH2DataSet.formulasDataTable)(New CH2DataSetTableAdapters.formulasTableAdapter).Rows.Cast(Of CH2DataSet.formulasRow).Single
+        Assert.Equal({"EXTRA", "HX * 2"}, {Guardada.nombre_hora, Guardada.formula})
+        Assert.Equal(Guardada.id, Formulas.FormulasBindingSource.Current("id"))
+        Cerrar(Formulas)
+    End Sub
+
+    <Fact>
+    Public Sub FormulasGuardas_NombreVacioReservadoODuplicado_YFormulaIncorrecta()
+        NuevaCarpeta()
+        Dim Existentes As New CH2DataSet.formulasDataTable
+        Existentes.AddformulasRow("EXTRA", "HX", 1, "")
+        Existentes.AddformulasRow("NOCHE", "HNN", 1, "")
+        Call New CH2DataSetTableAdapters.formulasTableAdapter().Update(Existentes)
+        Dim Formulas = MyProject.Forms.F_formulas
+        Formulas.Show()
+        Dim Textos = Mensajes(
+            Sub()
+                For Each Nombre In {" ", "i05", "HT", "noche"}
+                    Escribir(Formulas.Nombre_horaTextBox, Nombre)
+                Next
+                Formulas.FormulaTextBox.Text = "ZZZ"
+                Formulas.Button1.PerformClick()
+            End Sub)
+        Assert.Equal({"Es necesario especificar un nombre.",
+                      "Esta palabra no se puede emplear, forma parte de las palabras reservadas",
+                      "Esta palabra no se puede emplear, forma parte de las palabras reservadas",
+                      "El nombre no puede estar duplicado.",
+                      "Error, la fórmula no es correcta."}, Textos)
+        Cerrar(Formulas)
+    End Sub
+
+    <Fact>
+    Public Sub UsuarioDelSistemaNuevoSeGuarda_YSinNombreSeAvisa()
+        NuevaCarpeta()
+        Dim Sistema = MyProject.Forms.F_usuarios_sistema
+        Sistema.Show()
+        Sistema.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal({"El campo usuario no puede estar vacío"}, Mensajes(Sub() Escribir(Sistema.NombreTextBox, "")))
+        Escribir(Sistema.NombreTextBox, "ana")
+        Escribir(Sistema.ClaveTextBox, "secreta")
+        Sistema.Usuarios_sistemaBindingNavigatorSaveItem.PerformClick()
+        Dim Guardado = Leer(Of CH2DataSet.Usuarios_sistemaDataTable)(New CH2DataSetTableAdapters.Usuarios_sistemaTableAdapter).Rows.Cast(Of CH2DataSet.Usuarios_sistemaRow).Single
+        Assert.Equal({"ana", "secreta", "1"}, {Guardado.nombre, Guardado.clave, Guardado.privilegio.ToString})
+        Cerrar(Sistema)
+    End Sub
+
+    <Fact>
+    Public Sub TarjetasSeFiltranYSeImprimen()
+        NuevaCarpeta()
+        Dim Usuario = NuevoUsuario(1, 0)
+        Dim Tarjetas = Leer(Of CH2DataSet.TarjetasDataTable)(New CH2DataSetTableAdapters.TarjetasTableAdapter)
+        Tarjetas.AddTarjetasRow(Nothing, #1/1/2026#, #1/31/2026#, 7, False, 1).id_usuario = Usuario.id
+        Tarjetas.AddTarjetasRow(Nothing, #2/1/2026#, #2/28/2026#, 7, True, 1).id_usuario = Usuario.id
+        Tarjetas.AddTarjetasRow(Nothing, #2/1/2026#, #2/28/2026#, 8, True, 1).id_usuario = Usuario.id
+        Call New CH2DataSetTableAdapters.TarjetasTableAdapter().Update(Tarjetas)
+        Dim Control = MyProject.Forms.F_tarjetas
+        Control.Show()
+        Control.TextBox1.Text = "7"
+        Control.Button1.PerformClick()
+        Assert.Equal(2, Control.TarjetasBindingSource.Count)
+        Control.CheckBox1.Checked = True
+        Control.Button1.PerformClick()
+        Assert.Equal(1, Control.TarjetasBindingSource.Count)
+        Control.TextBox1.Text = "abc"
+        Control.Button1.PerformClick()
+        Assert.Equal(2, Control.TarjetasBindingSource.Count)
+        Dim Paginas = 0
+        Dialogo(Of PrintPreviewDialog)(Sub() Control.ToolStripButton1.PerformClick(),
+            Sub(Vista)
+                Paginas = Paginar(Vista.Document)
+                Vista.Close()
+            End Sub)
+        Assert.Equal(1, Paginas)
+        Control.Close()
     End Sub
 
 End Class
