@@ -36,6 +36,9 @@ Public Class F_formulas
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.formulas)
         Me.FormulasBindingSource.Sort = "nombre_hora"
         Me.Label2.Text = ""
+        ' Mono gives the focus back to the form's ActiveControl on each activation; left at the
+        ' SplitContainer, that takes it off the name box and its Validating repeats without end.
+        Me.ActiveControl = Me.Nombre_horaTextBox
     End Sub
 
     Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
