@@ -406,4 +406,16 @@ Public Class MaestrosTests
         Control.Close()
     End Sub
 
+    <Fact>
+    Public Sub FormulasYUsuariosDelSistemaVacios_AlActivarseNoAvisanDelNombre()
+        NuevaCarpeta()
+        For Each Formulario As Form In {MyProject.Forms.F_formulas, MyProject.Forms.F_usuarios_sistema}
+            Formulario.Show()
+            ' What the window manager's activation makes Mono do: the form selects its ActiveControl again.
+            Dim Activar = GetType(Form).GetMethod("SelectActiveControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.Empty(Mensajes(Sub() Activar.Invoke(Formulario, Nothing)))
+            Cerrar(Formulario)
+        Next
+    End Sub
+
 End Class
