@@ -34,8 +34,11 @@ Public Class F_formulas
         ' would read from the path set in the designer.
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.formulas)
-        Me.FormulasBindingSource.Sort = "Nombre_hora"
+        Me.FormulasBindingSource.Sort = "nombre_hora"
         Me.Label2.Text = ""
+        ' Mono gives the focus back to the form's ActiveControl on each activation; left at the
+        ' SplitContainer, that takes it off the name box and its Validating repeats without end.
+        Me.ActiveControl = Me.Nombre_horaTextBox
     End Sub
 
     Private Sub ListBox1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -32,7 +32,10 @@ Public Class F_usuarios_sistema
         Me.Tipo_usuariosTableAdapter.Fill(Me.CH2DataSet.Tipo_Usuarios)
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.Usuarios_sistema)
-        Me.Usuarios_sistemaBindingSource.Sort = "Nombre"
+        Me.Usuarios_sistemaBindingSource.Sort = "nombre"
+        ' Mono gives the focus back to the form's ActiveControl on each activation; left at the
+        ' SplitContainer, that takes it off the name box and its Validating repeats without end.
+        Me.ActiveControl = Me.NombreTextBox
 
 
     End Sub
