@@ -25,6 +25,13 @@ Module Entorno
         Return Carpeta
     End Function
 
+    ''' <summary>The program's start: Form1, the main form, shown.</summary>
+    Public Function Arrancar() As Form1
+        Dim Principal = ControlHorarioNet.My.MyProject.Forms.Form1
+        Principal.Show()
+        Return Principal
+    End Function
+
     ''' <summary>
     ''' Runs Accion answering each message box with Respuesta and handing any other modal form to
     ''' Dialogo; returns the texts of the message boxes in the order they were shown.

@@ -62,12 +62,6 @@ Public Class ListadosTests
         Archivo.WriteXml(IO.Path.Combine(Carpeta, "horas.lsp"), XmlWriteMode.WriteSchema)
     End Sub
 
-    Private Function Arrancar() As Form1
-        Dim Principal = MyProject.Forms.Form1
-        Principal.Show()
-        Return Principal
-    End Function
-
     ''' <summary>Listados > Listados > the first title, as the user picks it.</summary>
     Private Function AbrirListado(ByVal Principal As Form1) As F_listados
         Principal.ListadosGeneradosToolStripMenuItem1.DropDownItems(0).PerformClick()

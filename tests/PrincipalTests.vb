@@ -2,12 +2,6 @@ Imports ControlHorarioNet.My
 
 Public Class PrincipalTests
 
-    Private Function Arrancar() As Form1
-        Dim Principal = MyProject.Forms.Form1
-        Principal.Show()
-        Return Principal
-    End Function
-
     <Fact>
     Public Sub SinClaveValidaElProgramaQuedaLimitadoA20Usuarios()
         For Each Clave In {"", "clave erronea"}
