@@ -25,6 +25,26 @@ Module Entorno
         Return Carpeta
     End Function
 
+    ''' <summary>Runs SQL on the data folder's CH3, the ? taking Valores in order; returns the first value.</summary>
+    Public Function Consulta(ByVal Texto As String, ByVal ParamArray Valores() As Object) As Object
+        Using Conexion As Common.DbConnection = New CH2DataSetTableAdapters.UsuariosTableAdapter().Connection
+            Conexion.Open()
+            Dim Orden = Conexion.CreateCommand()
+            Orden.CommandText = Texto
+            For Each Valor In Valores
+                Dim Parametro = Orden.CreateParameter()
+                Parametro.Value = Valor
+                Orden.Parameters.Add(Parametro)
+            Next
+            Return Orden.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Raises what a control raises itself (OnClick, OnValidating...), as a user's action would.</summary>
+    Public Sub Llamar(ByVal Objeto As Object, ByVal Metodo As String, ByVal ParamArray Argumentos() As Object)
+        Objeto.GetType.GetMethod(Metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, Argumentos.Select(Function(a) a.GetType).ToArray, Nothing).Invoke(Objeto, Argumentos)
+    End Sub
+
     ''' <summary>The program's start: Form1, the main form, shown.</summary>
     Public Function Arrancar() As Form1
         Dim Principal = ControlHorarioNet.My.MyProject.Forms.Form1

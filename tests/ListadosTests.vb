@@ -8,22 +8,8 @@ Imports ControlHorarioNet.My
 ''' </summary>
 Public Class ListadosTests
 
-    Private Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
-        Using Conexion As Common.DbConnection = New CH2DataSetTableAdapters.UsuariosTableAdapter().Connection
-            Conexion.Open()
-            Dim Orden = Conexion.CreateCommand()
-            Orden.CommandText = Texto
-            For Each Valor In Valores
-                Dim Parametro = Orden.CreateParameter()
-                Parametro.Value = Valor
-                Orden.Parameters.Add(Parametro)
-            Next
-            Orden.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Sub Marcaje(ByVal IdUsuario As Integer, ByVal FechaHora As Date, ByVal Salida As Boolean, Optional ByVal Incidencia As Integer = 0)
-        Sql("INSERT INTO marcajes (FechaHora, entrada_salida, tipo, id_usuario, codigo_incidencia) VALUES (?, ?, 1, ?, ?)", FechaHora, If(Salida, 1, 0), IdUsuario, Incidencia)
+        Consulta("INSERT INTO marcajes (FechaHora, entrada_salida, tipo, id_usuario, codigo_incidencia) VALUES (?, ?, 1, ?, ?)", FechaHora, If(Salida, 1, 0), IdUsuario, Incidencia)
     End Sub
 
     ''' <summary>
@@ -32,14 +18,14 @@ Public Class ListadosTests
     ''' 07:52-15:07 and 09:30-13:30. The formulas TOTAL = HT, EXTRA = HX and MAL = ZZZ.
     ''' </summary>
     Private Sub Datos()
-        Sql("INSERT INTO usuarios (id, id_grupo, Nombre, Apellido1, Apellido2, nombre_completo) VALUES (1, 1, 'Ana', 'García', 'López', 'García López, Ana'), (2, 1, 'Luis', 'Pérez', 'Ruiz', 'Pérez Ruiz, Luis')")
-        Sql("INSERT INTO horarios (id, Nombre, Tipo, Tipo1, E3, S3, Datos) VALUES (2, 'Intensivo', 1, 1, '08:00', '15:00', 'REDONDEOS=15,0,15,0')")
-        Sql("INSERT INTO calendarios_dias (id_calendario, tipo, id_usuario, tipo_dia, id_horario, FechaHora, vacaciones) VALUES (1, 0, 0, 0, 2, ?, 0)", #3/4/2024#)
+        Consulta("INSERT INTO usuarios (id, id_grupo, Nombre, Apellido1, Apellido2, nombre_completo) VALUES (1, 1, 'Ana', 'García', 'López', 'García López, Ana'), (2, 1, 'Luis', 'Pérez', 'Ruiz', 'Pérez Ruiz, Luis')")
+        Consulta("INSERT INTO horarios (id, Nombre, Tipo, Tipo1, E3, S3, Datos) VALUES (2, 'Intensivo', 1, 1, '08:00', '15:00', 'REDONDEOS=15,0,15,0')")
+        Consulta("INSERT INTO calendarios_dias (id_calendario, tipo, id_usuario, tipo_dia, id_horario, FechaHora, vacaciones) VALUES (1, 0, 0, 0, 2, ?, 0)", #3/4/2024#)
         Marcaje(1, #3/4/2024 7:52:00 AM#, False)
         Marcaje(1, #3/4/2024 3:07:00 PM#, True)
         Marcaje(1, #3/5/2024 9:30:00 AM#, False)
         Marcaje(1, #3/5/2024 1:30:00 PM#, True)
-        Sql("INSERT INTO formulas (nombre_hora, formula, tipo) VALUES ('TOTAL', 'HT', 1), ('EXTRA', 'HX', 1), ('MAL', 'ZZZ', 1)")
+        Consulta("INSERT INTO formulas (nombre_hora, formula, tipo) VALUES ('TOTAL', 'HT', 1), ('EXTRA', 'HX', 1), ('MAL', 'ZZZ', 1)")
     End Sub
 
     ''' <summary>A saved definition "Horas del mes" as the editor writes it; MAL is not visible.</summary>
@@ -156,7 +142,7 @@ Public Class ListadosTests
         Dim Carpeta = NuevaCarpeta()
         Lista(Carpeta)
         For i = 1 To 21
-            Sql("INSERT INTO usuarios (Nombre, Apellido1, Apellido2) VALUES (?, 'A', 'B')", "N" & i.ToString("00"))
+            Consulta("INSERT INTO usuarios (Nombre, Apellido1, Apellido2) VALUES (?, 'A', 'B')", "N" & i.ToString("00"))
         Next
         Dim Principal = Arrancar()
         Dim Listado = AbrirListado(Principal)
@@ -170,8 +156,8 @@ Public Class ListadosTests
         Dim Carpeta = NuevaCarpeta()
         Datos()
         Lista(Carpeta)
-        Sql("UPDATE incidencias SET descripcion = 'Corte', modo = 5 WHERE codigo = 7")
-        Sql("UPDATE incidencias SET descripcion = 'Montaje', modo = 6 WHERE codigo = 8")
+        Consulta("UPDATE incidencias SET descripcion = 'Corte', modo = 5 WHERE codigo = 7")
+        Consulta("UPDATE incidencias SET descripcion = 'Montaje', modo = 6 WHERE codigo = 8")
         Marcaje(2, #3/4/2024 9:30:00 AM#, False, 7)
         Marcaje(2, #3/4/2024 11:00:00 AM#, True, 7)
         Marcaje(2, #3/4/2024 11:00:00 AM#, False, 8)

@@ -10,7 +10,7 @@ Public Class MaestrosTests
     ' form's checks and hands the value to the binding.
     Private Sub Escribir(ByVal Caja As Control, ByVal Texto As String)
         Caja.Text = Texto
-        Caja.GetType.GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Caja, {New ComponentModel.CancelEventArgs})
+        Llamar(Caja, "OnValidating", New ComponentModel.CancelEventArgs)
     End Sub
 
     ' Mensajes with the modal form that Accion opens handed to Manejo; a failure there closes the form
@@ -38,7 +38,7 @@ Public Class MaestrosTests
     End Function
 
     Private Sub Pulsar(ByVal Etiqueta As Control)
-        Etiqueta.GetType.GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Etiqueta, {EventArgs.Empty})
+        Llamar(Etiqueta, "OnClick", EventArgs.Empty)
     End Sub
 
     Private Function Leer(Of T As {DataTable, New})(ByVal Adaptador As CH2DataSetTableAdapters.TableAdapterBase) As T
@@ -75,8 +75,7 @@ Public Class MaestrosTests
 
     ' The program started and Calendarios opened from its label in the main window, with a new calendar.
     Private Function NuevoCalendario() As F_calendarios
-        MyProject.Forms.Form1.Show()
-        Pulsar(MyProject.Forms.Form1.Label3)
+        Pulsar(Arrancar().Label3)
         Dim Calendarios = MyProject.Forms.F_calendarios
         Calendarios.BindingNavigatorAddNewItem.PerformClick()
         Return Calendarios

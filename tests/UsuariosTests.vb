@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ControlHorarioNet.My
 
 ''' <summary>
@@ -13,7 +12,7 @@ Public Class UsuariosTests
         NuevaCarpeta()
         For Each Nombre In Nombres
             Dim Partes = Nombre.Split(" "c)
-            SQL.SendSQL(MySettings.Default.CH2ConnectionString, "INSERT INTO usuarios (id_grupo, Nombre, Apellido1, nombre_completo) VALUES (1, '" & Partes(1) & "', '" & Partes(0) & "', '" & Partes(0) & ", " & Partes(1) & "')", 2, Nothing)
+            Consulta("INSERT INTO usuarios (id_grupo, Nombre, Apellido1, nombre_completo) VALUES (1, ?, ?, ?)", Partes(1), Partes(0), Partes(0) & ", " & Partes(1))
         Next
         Dim Ficha = MyProject.Forms.F_usuarios
         Mensajes(Sub() Ficha.Show())
@@ -24,12 +23,6 @@ Public Class UsuariosTests
         Mensajes(Sub() Ficha.Close(), Respuesta:=DialogResult.No)
     End Sub
 
-    Private Function Valor(ByVal Consulta As String) As Object
-        Dim Resultado As Object = Nothing
-        SQL.SendSQL(MySettings.Default.CH2ConnectionString, Consulta, 1, Resultado)
-        Return Resultado
-    End Function
-
     ' What leaving a field does: Validating (the binding writes the field), then Validated.
     Private Function Salir(ByVal Campo As Control) As List(Of String)
         Return Mensajes(
@@ -39,10 +32,6 @@ Public Class UsuariosTests
                 If Not Evento.Cancel Then Llamar(Campo, "OnValidated", EventArgs.Empty)
             End Sub)
     End Function
-
-    Private Sub Llamar(ByVal Objeto As Object, ByVal Metodo As String, ParamArray Argumentos() As Object)
-        Objeto.GetType.GetMethod(Metodo, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, Argumentos.Select(Function(a) a.GetType).ToArray, Nothing).Invoke(Objeto, Argumentos)
-    End Sub
 
     ' A cell typed in, then the user moves to the cell Salida of the same row.
     Private Sub Escribir(ByVal Rejilla As DataGridView, ByVal Fila As Integer, ByVal Columna As String, ByVal Texto As String, ByVal Salida As String)
@@ -55,13 +44,12 @@ Public Class UsuariosTests
     <Fact>
     Public Sub AltaEdicionYGuardadoDeUnUsuario()
         NuevaCarpeta()
-        Dim Principal = MyProject.Forms.Form1
-        Principal.Show()
+        Dim Principal = Arrancar()
         Mensajes(Sub() Principal.UsuariosToolStripMenuItem.PerformClick())
         Dim Ficha = MyProject.Forms.F_usuarios
         Mensajes(Sub() Ficha.BindingNavigatorAddNewItem.PerformClick())
         ' Saved at once, with the id the database gave it.
-        Assert.Equal(CInt(Valor("SELECT max(id) FROM usuarios")), Ficha.UsuariosBindingSource.Current("id"))
+        Assert.Equal(CInt(Consulta("SELECT max(id) FROM usuarios")), Ficha.UsuariosBindingSource.Current("id"))
         Assert.Equal("Nombre", Ficha.NombreTextBox.Text)
         Ficha.NombreTextBox.Text = "Ana"
         Salir(Ficha.NombreTextBox)
@@ -70,7 +58,7 @@ Public Class UsuariosTests
         Ficha.NIFTextBox.Text = "12345678Z"
         Salir(Ficha.NIFTextBox)
         Mensajes(Sub() Ficha.UsuariosBindingNavigatorSaveItem.PerformClick())
-        Assert.Equal("García , Ana", Valor("SELECT nombre_completo FROM usuarios WHERE nif = '12345678Z'"))
+        Assert.Equal("García , Ana", Consulta("SELECT nombre_completo FROM usuarios WHERE nif = '12345678Z'"))
         Cerrar(Ficha)
         Principal.Close()
     End Sub
@@ -101,10 +89,10 @@ Public Class UsuariosTests
         Assert.Equal({"El campo nombre no puede estar vacío"}, Salir(Ficha.NombreTextBox))
         Ficha.NombreTextBox.Text = "Ana"
         Assert.Equal({"¿Desea eliminar este registro?"}, Mensajes(Sub() Ficha.BindingNavigatorDeleteItem.PerformClick(), Respuesta:=DialogResult.Yes))
-        Assert.Equal(2L, Valor("SELECT count(*) FROM usuarios"))
+        Assert.Equal(2L, Consulta("SELECT count(*) FROM usuarios"))
         Assert.Single(Mensajes(Sub() Ficha.Close(), Respuesta:=DialogResult.Yes))
-        Assert.Equal("Luis", Valor("SELECT nombre FROM usuarios"))
-        Assert.Equal(1L, Valor("SELECT count(*) FROM usuarios"))
+        Assert.Equal("Luis", Consulta("SELECT nombre FROM usuarios"))
+        Assert.Equal(1L, Consulta("SELECT count(*) FROM usuarios"))
     End Sub
 
     <Fact>
@@ -112,7 +100,7 @@ Public Class UsuariosTests
         Dim Ficha = Abrir(Enumerable.Range(1, 20).Select(Function(i) "Apellido" & i & " Nombre").ToArray)
         M_variables.MAX_USUARIOS = 20
         Assert.Equal({"la versión actual del programa sólo permite la creación de 20 usuarios."}, Mensajes(Sub() Ficha.BindingNavigatorAddNewItem.PerformClick()))
-        Assert.Equal(20L, Valor("SELECT count(*) FROM usuarios"))
+        Assert.Equal(20L, Consulta("SELECT count(*) FROM usuarios"))
         Assert.Equal(20, Ficha.UsuariosBindingSource.Count)
         Cerrar(Ficha)
     End Sub
@@ -136,9 +124,9 @@ Public Class UsuariosTests
         Assert.Equal({"Para desactivar esta asignación es necesario especificar el valor en el campo fecha_hasta"}, Desmarcar(1))
         Escribir(Rejilla, 0, "DG1_fecha_hasta", "31/03/2026", "DG1_tarjeta")
         Assert.Equal({"¿Desea desactivar la tarjeta 7 y guardar en el histórico la información de la asignación durante el periodo del 01/03/26 al 31/03/26 ?"}, Desmarcar(0))
-        Assert.Equal(False, Valor("SELECT activa FROM tarjetas WHERE tarjeta = 7"))
-        Assert.Equal(#3/31/2026#, Valor("SELECT fecha_hasta FROM tarjetas WHERE tarjeta = 7"))
-        Assert.Equal(True, Valor("SELECT activa FROM tarjetas WHERE tarjeta = 8"))
+        Assert.Equal(False, Consulta("SELECT activa FROM tarjetas WHERE tarjeta = 7"))
+        Assert.Equal(#3/31/2026#, Consulta("SELECT fecha_hasta FROM tarjetas WHERE tarjeta = 7"))
+        Assert.Equal(True, Consulta("SELECT activa FROM tarjetas WHERE tarjeta = 8"))
         Cerrar(Ficha)
     End Sub
 
@@ -155,7 +143,7 @@ Public Class UsuariosTests
         Llamar(Rejilla, "OnCellContentClick", New DataGridViewCellEventArgs(Rejilla.CurrentCell.ColumnIndex, 0))
         Rejilla.EndEdit()
         Rejilla.CurrentCell = Rejilla.Rows(1).Cells("Vacaciones")
-        Assert.Equal(True, Valor("SELECT vacaciones FROM calendarios_dias WHERE tipo = 1 AND id_usuario = 1 AND id_calendario = 0"))
+        Assert.Equal(True, Consulta("SELECT vacaciones FROM calendarios_dias WHERE tipo = 1 AND id_usuario = 1 AND id_calendario = 0"))
         Ficha.Button5.PerformClick()
         Assert.Equal({"P", "G"}, Rejilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tipo_calendario").Value))
         Cerrar(Ficha)
@@ -182,7 +170,7 @@ Public Class UsuariosTests
         Assert.Equal({"¿Desea aplicar la programación múltiple al calendario?"}, Textos)
         ' Two days applied, one skipped, two applied; the calendar tab shows them.
         Assert.Equal("P P G P P", String.Join(" ", Ficha.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("tipo_calendario").Value)))
-        Assert.Equal(4L, Valor("SELECT count(*) FROM calendarios_dias WHERE tipo = 1 AND id_usuario = 1 AND tipo_dia = 1"))
+        Assert.Equal(4L, Consulta("SELECT count(*) FROM calendarios_dias WHERE tipo = 1 AND id_usuario = 1 AND tipo_dia = 1"))
         Cerrar(Ficha)
     End Sub
 
@@ -190,7 +178,7 @@ Public Class UsuariosTests
     Public Sub MarcajesManualesAñadirEditarYBorrar()
         Dim Ficha = Abrir("García Ana")
         ' An incidence deleted from the catalogue: the codes no longer follow the list positions.
-        SQL.SendSQL(MySettings.Default.CH2ConnectionString, "DELETE FROM incidencias WHERE codigo = 5", 2, Nothing)
+        Consulta("DELETE FROM incidencias WHERE codigo = 5")
         Cerrar(Ficha)
         Ficha = MyProject.Forms.F_usuarios
         Mensajes(Sub() Ficha.Show())
@@ -203,7 +191,7 @@ Public Class UsuariosTests
         Ficha.ComboBox3.SelectedIndex = 1
         Ficha.ComboBox4.SelectedIndex = 0
         Ficha.Button1.PerformClick()
-        Assert.Equal(6L, Valor("SELECT codigo_incidencia FROM marcajes WHERE entrada_salida = 0"))
+        Assert.Equal(6L, Consulta("SELECT codigo_incidencia FROM marcajes WHERE entrada_salida = 0"))
         Ficha.Fecha_marcajes_desde.Value = #3/2/2026#
         Ficha.Fecha_marcajes_hasta.Value = #3/2/2026#
         Ficha.Button7.PerformClick()
@@ -211,11 +199,11 @@ Public Class UsuariosTests
         Assert.Equal(2, Rejilla.Rows.Count)
         Escribir(Rejilla, 0, "SubCodigo", "12", "habilitado")
         Rejilla.CurrentCell = Rejilla.Rows(1).Cells("SubCodigo")
-        Assert.Equal(12L, Valor("SELECT subcodigo FROM marcajes WHERE entrada_salida = 0"))
+        Assert.Equal(12L, Consulta("SELECT subcodigo FROM marcajes WHERE entrada_salida = 0"))
         ' What the grid raises on the Del key (Mono's grid raises nothing and only drops the row).
         Assert.Equal({"¿Desea eliminar este registro?"}, Mensajes(Sub() Llamar(Rejilla, "OnUserDeletingRow", New DataGridViewRowCancelEventArgs(Rejilla.Rows(1))), Respuesta:=DialogResult.Yes))
-        Assert.Equal(0L, Valor("SELECT count(*) FROM marcajes WHERE entrada_salida = 1"))
-        Assert.Equal(1L, Valor("SELECT count(*) FROM marcajes"))
+        Assert.Equal(0L, Consulta("SELECT count(*) FROM marcajes WHERE entrada_salida = 1"))
+        Assert.Equal(1L, Consulta("SELECT count(*) FROM marcajes"))
         Cerrar(Ficha)
     End Sub
 
@@ -223,7 +211,7 @@ Public Class UsuariosTests
     Public Sub LosContratosSonLosDelUsuarioActual()
         Dim Ficha = Abrir("García Ana", "López Luis")
         For Each Usuario In {1, 2, 2}
-            SQL.SendSQL(MySettings.Default.CH2ConnectionString, "INSERT INTO usuarios_contratos (id_usuario, fecha_inicio, fecha_final, horas_mensuales) VALUES (" & Usuario & ", #01/01/2026#, #12/31/2026#, 160)", 2, Nothing)
+            Consulta("INSERT INTO usuarios_contratos (id_usuario, fecha_inicio, fecha_final, horas_mensuales) VALUES (?, #01/01/2026#, #12/31/2026#, 160)", Usuario)
         Next
         Ficha.UsuariosBindingSource.Position = 1
         Assert.Equal({2, 2}, Ficha.CH2DataSet.Usuarios_Contratos.Rows.Cast(Of DataRow).Select(Function(c) CInt(c("id_usuario"))))
@@ -239,7 +227,7 @@ Public Class UsuariosTests
         SQL.SendSQLIDENTITY(MySettings.Default.CH2ConnectionString, "INSERT INTO marcajes (FechaHora, tipo, id_usuario) VALUES (#03/02/2026 08:00#, 1, 1)", Primero)
         SQL.SendSQLIDENTITY(MySettings.Default.CH2ConnectionString, "INSERT INTO marcajes (FechaHora, tipo, id_usuario) VALUES (#03/02/2026 14:00#, 1, 1)", Segundo)
         Assert.Equal(Primero + 1, Segundo)
-        Assert.Equal(#3/2/2026 2:00:00 PM#, Valor("SELECT FechaHora FROM marcajes WHERE id = " & Segundo))
+        Assert.Equal(#3/2/2026 2:00:00 PM#, Consulta("SELECT FechaHora FROM marcajes WHERE id = ?", Segundo))
     End Sub
 
     <Fact>
@@ -258,7 +246,7 @@ Public Class UsuariosTests
         Assert.Equal("P10", Leer())
         M_Funciones_Acceso_Datos.GrabarDiaCalendario(1, #3/2/2026#, 2, 1, True)
         Assert.Equal("P21", Leer())
-        Assert.Equal(1L, Valor("SELECT count(*) FROM calendarios_dias WHERE id_usuario = 1"))
+        Assert.Equal(1L, Consulta("SELECT count(*) FROM calendarios_dias WHERE id_usuario = 1"))
     End Sub
 
     <Fact>
@@ -270,7 +258,7 @@ Public Class UsuariosTests
         Assert.False(M_asignaciones.Verificar_Asignacion(Conexion, 2, 7, #4/1/2026#, Mensaje))
         Assert.Equal("No se puede realizar la asignación, la tarjeta ya está activa.", Mensaje)
         ' Deactivated on 31/03: a start on that day still overlaps, the next day is free.
-        M_asignaciones.Modificar_Asignacion(Conexion, CInt(Valor("SELECT id FROM tarjetas")), 7, #3/1/2026#, #3/31/2026#, 0)
+        M_asignaciones.Modificar_Asignacion(Conexion, CInt(Consulta("SELECT id FROM tarjetas")), 7, #3/1/2026#, #3/31/2026#, 0)
         Assert.False(M_asignaciones.Verificar_Asignacion(Conexion, 2, 7, #3/31/2026#, Mensaje))
         Assert.StartsWith("No se puede realizar, existen otras asignaciones", Mensaje)
         Assert.True(M_asignaciones.Verificar_Asignacion(Conexion, 2, 7, #4/1/2026#, Mensaje))
