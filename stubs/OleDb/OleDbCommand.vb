@@ -54,7 +54,10 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(ByVal behavior As CommandBehavior) As DbDataReader
-            Dim Lector = Comando().ExecuteReader(behavior)
+            Dim Orden = Comando()
+            Dim Lector = Orden.ExecuteReader(behavior)
+            ' Disposed now, the reader disposes it on closing: its statements are released then, not by the finalizer.
+            Orden.Dispose()
             ' The connection keeps the readers still open, to close them with itself.
             Connection.Lectores.RemoveAll(Function(r) If(TryCast(r.Target, DbDataReader)?.IsClosed, True))
             Connection.Lectores.Add(New WeakReference(Lector))
