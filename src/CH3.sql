@@ -172,8 +172,7 @@ INSERT INTO calendarios (id, Nombre) VALUES (1, 'Base');
 INSERT INTO grupos (id, Nombre, id_calendario) VALUES (1, 'Administración', 1);
 INSERT INTO horarios (id, Nombre, Tipo, Tipo1, Datos) VALUES (1, 'Libre', 0, 1, '');
 
-INSERT INTO tipo_dia (id, Descripcion) VALUES
-    (0, 'Laborable'), (1, 'Festivo'), (2, 'Festivo nacional'), (3, 'Fin de semana');
+INSERT INTO tipo_dia (id, Descripcion) VALUES (0, 'Laborable'), (1, 'Festivo');
 INSERT INTO tipo_horario (id, codigo, descripcion) VALUES
     (1, 0, 'Libre'), (2, 1, 'Intensivo'), (3, 2, 'Partido');
 INSERT INTO Tipo_horariolibre (codigo, descripcion) VALUES

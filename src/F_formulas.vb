@@ -147,8 +147,10 @@ Public Class F_formulas
     End Sub
 
     Private Sub ListBox1_DoubleClick1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
-        ' The reserved word is appended with no separator.
+        ' The reserved word is appended with no separator. Text set in code reaches the row only
+        ' when written (Mono's Validate does not write it).
         Me.FormulaTextBox.Text = Me.FormulaTextBox.Text & Me.ListBox1.Text
+        Me.FormulaTextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -172,6 +174,7 @@ Public Class F_formulas
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.FormulaTextBox.Text = ""
+        Me.FormulaTextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub SplitContainer2_Panel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles SplitContainer2.Panel2.Paint

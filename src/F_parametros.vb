@@ -8,6 +8,7 @@ Public Class F_parametros
         CheckBox2.Checked = My.Settings.IsAusencias
         CheckBox3.Checked = My.Settings.IsHorasReales
         NumericUpDown1.Value = My.Settings.ListadosColumnas
+        AddHandler NumericUpDown1.Validating, AddressOf NumeroEscrito
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

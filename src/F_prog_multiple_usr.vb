@@ -13,6 +13,8 @@ Public Class F_prog_multiple_usr
 
         Me.HorariosTableAdapter.Fill(Me.CH2DataSet.Horarios)
         Me.Tipo_diaTableAdapter.Fill(Me.CH2DataSet.tipo_dia)
+        AddHandler Numeric_Aplicar.Validating, AddressOf NumeroEscrito
+        AddHandler Numeric_NoAplicar.Validating, AddressOf NumeroEscrito
         
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

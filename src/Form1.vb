@@ -193,13 +193,15 @@ Public Class Form1
 
     Private Sub FórmulasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FórmulasToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor
-        F_formulas.ShowDialog(Me)
+        ' Already open from its label (Show), it is brought to the front.
+        If F_formulas.Visible Then F_formulas.Activate() Else F_formulas.ShowDialog(Me)
         Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub CalendariosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendariosToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor
-        F_calendarios.ShowDialog()
+        ' Already open from its label (Show), it is brought to the front.
+        If F_calendarios.Visible Then F_calendarios.Activate() Else F_calendarios.ShowDialog()
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -16,7 +16,7 @@ Partial Module M_resultados
 
         If Not IsNothing(Datos) Then
             If Datos.ToString > "" Then
-                Dim lineas = Split(Datos, vbCrLf)
+                Dim lineas = Split(Replace(Datos, vbCrLf, vbLf), vbLf)
                 For lineas_i = 0 To UBound(lineas)
                     Dim resultado = Split(lineas(lineas_i), "=")
                     ' Lines with zero or several "=" are skipped, so values containing "=" never

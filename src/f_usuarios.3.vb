@@ -135,6 +135,7 @@ Partial Public Class F_usuarios
         ' binds before their panels are placed, so that their bindings start.
         Me.GroupBox3.BindingContext = Me.BindingContext
         Me.TabControl1.BindingContext = Me.BindingContext
+        AddHandler NumericUpDown1.Validating, AddressOf NumeroEscrito
 
         Select Case 0
             Case 0

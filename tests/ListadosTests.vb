@@ -210,9 +210,29 @@ Public Class ListadosTests
     End Sub
 
     <Fact>
+    Public Sub CadaTipoDeDiaQueSeOfreceTieneNombreEnLosResultados()
+        NuevaCarpeta()
+        Datos()
+        Dim Tipos As New CH2DataSet.tipo_diaDataTable
+        Call New CH2DataSetTableAdapters.tipo_diaTableAdapter().Fill(Tipos)
+        For Each Tipo In Tipos.Rows.Cast(Of CH2DataSet.tipo_diaRow)
+            Consulta("UPDATE calendarios_dias SET tipo_dia = ?", Tipo.id)
+            Dim Usuarios As New DataTable
+            Usuarios.Columns.Add("id", GetType(Integer))
+            Usuarios.Rows.Add(1)
+            Dim Resultados As New CH2DataSet
+            Resultados.temp_resultados.Columns.Add("Estado")
+            GenerarResultados(#3/4/2024#, #3/4/2024#, Usuarios, Resultados.temp_resultados, Resultados.Temp_resultados_detalle, New DataTable, 0, Nothing)
+            Assert.Contains(Resultados.temp_resultados.Rows(0)("tipo_dia").ToString, {"Lab", "Fes"})
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ConHorasRealesElDetalleLlevaLasHorasDeLosMarcajes()
         NuevaCarpeta()
         Datos()
+        ' Datos on two lines as the schedule's box keeps them (line feeds alone under Mono).
+        Consulta("UPDATE horarios SET Datos = ? WHERE id = 2", "REDONDEOS=15,0,15,0" & vbLf & "NOPRODUCTIVO=20,0,20,30")
         For Each Reales In {False, True}
             MySettings.Default.IsHorasReales = Reales
             Dim Usuarios As New DataTable
@@ -222,7 +242,7 @@ Public Class ListadosTests
             Resultados.temp_resultados.Columns.Add("Estado")
             GenerarResultados(#3/4/2024#, #3/4/2024#, Usuarios, Resultados.temp_resultados, Resultados.Temp_resultados_detalle, New DataTable, 0, Nothing)
             Dim Franjas = Resultados.Temp_resultados_detalle.Select().Select(Function(r) String.Join(" ", r("entrada"), r("salida"), r("descripcion")))
-            Assert.Equal(If(Reales, {"07:52 15:00 HND", "15:00 15:07 HXD"}, {"08:00 15:00 HND", "15:00 15:15 HXD"}), Franjas)
+            Assert.Equal(If(Reales, {"07:52 15:00 HND", "15:00 15:07 HXD", "20:00 20:30 TNP"}, {"08:00 15:00 HND", "15:00 15:15 HXD", "20:00 20:30 TNP"}), Franjas)
         Next
     End Sub
 

@@ -336,6 +336,34 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
+    Public Sub UnaPalabraAñadidaConDobleClicSeGuardaEnLaFormula()
+        NuevaCarpeta()
+        Dim Formulas = MyProject.Forms.F_formulas
+        Formulas.Show()
+        Formulas.BindingNavigatorAddNewItem.PerformClick()
+        Escribir(Formulas.Nombre_horaTextBox, "EXTRA")
+        Escribir(Formulas.FormulaTextBox, "2 * ")
+        Formulas.ListBox1.SelectedIndex = Formulas.ListBox1.FindStringExact("HX")
+        Llamar(Formulas.ListBox1, "OnDoubleClick", EventArgs.Empty)
+        Formulas.FormulasBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("2 * HX", Leer(Of CH2DataSet.formulasDataTable)(New CH2DataSetTableAdapters.formulasTableAdapter).Rows.Cast(Of CH2DataSet.formulasRow).Single.formula)
+        Cerrar(Formulas)
+    End Sub
+
+    <Fact>
+    Public Sub AbiertosDesdeSuEtiqueta_ElMenuLosTraeDelante()
+        NuevaCarpeta()
+        Dim Principal = Arrancar()
+        Pulsar(Principal.Label3)
+        Principal.CalendariosToolStripMenuItem.PerformClick()
+        Pulsar(Principal.Label9)
+        Principal.FórmulasToolStripMenuItem.PerformClick()
+        Assert.True(MyProject.Forms.F_calendarios.Visible AndAlso MyProject.Forms.F_formulas.Visible)
+        Cerrar(MyProject.Forms.F_formulas)
+        Cerrar(MyProject.Forms.F_calendarios)
+    End Sub
+
+    <Fact>
     Public Sub FormulasGuardas_NombreVacioReservadoODuplicado_YFormulaIncorrecta()
         NuevaCarpeta()
         Dim Existentes As New CH2DataSet.formulasDataTable

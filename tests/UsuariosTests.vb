@@ -161,8 +161,11 @@ Public Class UsuariosTests
                 Programacion.Combo_TipoDia.SelectedIndex = 1
                 Programacion.Fecha_Desde.Value = #3/2/2026#
                 Programacion.Fecha_Hasta.Value = #3/6/2026#
-                Programacion.Numeric_Aplicar.Value = 2
-                Programacion.Numeric_NoAplicar.Value = 1
+                ' Typed and left, as the user does (Mono's box missed a typed number).
+                Programacion.Numeric_Aplicar.Text = "2"
+                Llamar(Programacion.Numeric_Aplicar, "OnValidating", New ComponentModel.CancelEventArgs)
+                Programacion.Numeric_NoAplicar.Text = "1"
+                Llamar(Programacion.Numeric_NoAplicar, "OnValidating", New ComponentModel.CancelEventArgs)
                 Programacion.Button4.PerformClick()
                 Programacion.Button1.PerformClick()
             End Sub)

@@ -1,0 +1,16 @@
+''' <summary>
+''' Handlers that the forms join to their controls so that these work under Mono's Windows Forms
+''' as they do under .NET's; under .NET each one finds nothing to do.
+''' </summary>
+Module M_controles
+
+    ''' <summary>
+    ''' Validating of a NumericUpDown: the number typed in it becomes its Value. Mono's box misses a
+    ''' typed change that follows a Value set or read, and keeps the old number.
+    ''' </summary>
+    Public Sub NumeroEscrito(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        Dim Caja As NumericUpDown = sender
+        If IsNumeric(Caja.Text) Then Caja.Value = Math.Min(Math.Max(CDec(Caja.Text), Caja.Minimum), Caja.Maximum)
+    End Sub
+
+End Module
