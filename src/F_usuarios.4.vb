@@ -228,6 +228,19 @@ Partial Public Class F_usuarios
         Me.Cursor = Cursors.Default
 
     End Sub
+    ''' <summary>
+    ''' Mono's grid raises neither UserDeletingRow nor UserDeletedRow: on Del it removes the selected
+    ''' rows after KeyDown. There both handlers run from here, and a row the first refuses is unselected.
+    ''' </summary>
+    Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
+        If e.KeyCode <> Keys.Delete OrElse Type.GetType("Mono.Runtime") Is Nothing Then Return
+        For Each Fila As DataGridViewRow In DataGridView2.SelectedRows
+            Dim Borrado As New DataGridViewRowCancelEventArgs(Fila)
+            DataGridView2_UserDeletingRow(sender, Borrado)
+            Fila.Selected = Not Borrado.Cancel
+        Next
+        BeginInvoke(New Action(Sub() DataGridView2_UserDeletedRow(sender, Nothing)))
+    End Sub
     Private Sub DataGridView2_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles DataGridView2.UserDeletingRow
 
         ' Header rows (tipo 0) cannot be deleted. Other rows are deleted from the database as soon

@@ -203,10 +203,21 @@ Public Class UsuariosTests
         Escribir(Rejilla, 0, "SubCodigo", "12", "habilitado")
         Rejilla.CurrentCell = Rejilla.Rows(1).Cells("SubCodigo")
         Assert.Equal(12L, Consulta("SELECT subcodigo FROM marcajes WHERE entrada_salida = 0"))
-        ' What the grid raises on the Del key (Mono's grid raises nothing and only drops the row).
-        Assert.Equal({"¿Desea eliminar este registro?"}, Mensajes(Sub() Llamar(Rejilla, "OnUserDeletingRow", New DataGridViewRowCancelEventArgs(Rejilla.Rows(1))), Respuesta:=DialogResult.Yes))
+        ' The Del key on the selected punch: No keeps it, Sí deletes it.
+        Dim Suprimir = Function(Respuesta As DialogResult) Mensajes(
+            Sub()
+                Rejilla.Rows(1).Selected = True
+                Llamar(Rejilla, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                Application.DoEvents()
+            End Sub, Respuesta)
+        Assert.Equal({"¿Desea eliminar este registro?"}, Suprimir(DialogResult.No))
+        Assert.Equal(2L, Consulta("SELECT count(*) FROM marcajes"))
+        Assert.Equal(2, Rejilla.Rows.Count)
+        Assert.Equal({"¿Desea eliminar este registro?"}, Suprimir(DialogResult.Yes))
         Assert.Equal(0L, Consulta("SELECT count(*) FROM marcajes WHERE entrada_salida = 1"))
         Assert.Equal(1L, Consulta("SELECT count(*) FROM marcajes"))
+        Assert.Equal(1, Rejilla.Rows.Count)
+        Assert.False(Ficha.CH2DataSet.HasChanges)
         Cerrar(Ficha)
     End Sub
 
