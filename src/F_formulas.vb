@@ -35,6 +35,7 @@ Public Class F_formulas
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.formulas)
         Me.FormulasBindingSource.Sort = "nombre_hora"
+        AddHandler FormulasBindingSource.ListChanged, AddressOf SeguirFilaMovida
         Me.Label2.Text = ""
         ' Mono gives the focus back to the form's ActiveControl on each activation; left at the
         ' SplitContainer, that takes it off the name box and its Validating repeats without end.

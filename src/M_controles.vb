@@ -13,4 +13,14 @@ Module M_controles
         If IsNumeric(Caja.Text) Then Caja.Value = Math.Min(Math.Max(CDec(Caja.Text), Caja.Minimum), Caja.Maximum)
     End Sub
 
+    ''' <summary>
+    ''' ListChanged of a sorted BindingSource: the current row that an edit moves in the sort stays
+    ''' current. Mono's CurrencyManager keeps the position, and the bound boxes are then written into
+    ''' the row that took its place.
+    ''' </summary>
+    Public Sub SeguirFilaMovida(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Dim Origen As BindingSource = sender
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = Origen.Position Then Origen.Position = e.NewIndex
+    End Sub
+
 End Module

@@ -186,6 +186,7 @@ Partial Public Class F_usuarios
 
         Me.DateTimePicker1.Value = Now
         UsuariosBindingSource.Sort = "nombre_completo"
+        AddHandler UsuariosBindingSource.ListChanged, AddressOf SeguirFilaMovida
         Me.DateTimeMarcaje.Value = Now
         Me.ComboBox3.SelectedIndex = 0
         Me.ComboBox4.SelectedIndex = 0

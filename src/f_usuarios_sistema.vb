@@ -33,6 +33,7 @@ Public Class F_usuarios_sistema
         Me.OleDbConnection1.ConnectionString = My.Settings.CH2ConnectionString
         Me.OleDbDataAdapter1.Fill(Me.CH2DataSet.Usuarios_sistema)
         Me.Usuarios_sistemaBindingSource.Sort = "nombre"
+        AddHandler Usuarios_sistemaBindingSource.ListChanged, AddressOf SeguirFilaMovida
         ' Mono gives the focus back to the form's ActiveControl on each activation; left at the
         ' SplitContainer, that takes it off the name box and its Validating repeats without end.
         Me.ActiveControl = Me.NombreTextBox

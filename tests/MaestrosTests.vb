@@ -389,6 +389,19 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
+    Public Sub UnNombreQueCambiaDePuestoEnLaListaNoSeEscribeEnOtroRegistro()
+        NuevaCarpeta()
+        Consulta("INSERT INTO usuarios_sistema (nombre, clave, privilegio) VALUES ('ana', 'clave1', 0), ('luis', 'clave2', 0)")
+        Dim Sistema = MyProject.Forms.F_usuarios_sistema
+        Sistema.Show()
+        Sistema.ListBox1.SelectedIndex = 1
+        Escribir(Sistema.NombreTextBox, "alberto")
+        Assert.Single(Mensajes(Sub() Sistema.Close(), DialogResult.Yes))
+        Dim Guardados = Leer(Of CH2DataSet.Usuarios_sistemaDataTable)(New CH2DataSetTableAdapters.Usuarios_sistemaTableAdapter).Rows.Cast(Of CH2DataSet.Usuarios_sistemaRow)
+        Assert.Equal({"ana clave1", "alberto clave2"}, Guardados.Select(Function(u) u.nombre & " " & u.clave))
+    End Sub
+
+    <Fact>
     Public Sub UsuarioDelSistemaNuevoSeGuarda_YSinNombreSeAvisa()
         NuevaCarpeta()
         Dim Sistema = MyProject.Forms.F_usuarios_sistema
