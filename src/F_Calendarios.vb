@@ -32,6 +32,7 @@ Public Class F_calendarios
         Me.HorariosTableAdapter.Fill(Me.CH2DataSet.Horarios)
         Me.Tipo_diaTableAdapter.Fill(Me.CH2DataSet.tipo_dia)
         Me.CalendariosTableAdapter.Fill(Me.CH2DataSet.Calendarios)
+        UnirCombos(Temp_calendarioDataGridView)
     End Sub
 
     Private Sub CalendariosBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendariosBindingNavigatorSaveItem.Click

@@ -13,6 +13,7 @@ Public Class F_incidencias_ch
         ' The two lookup tables are filled first so the tipo and Modo combo columns can resolve
         ' each row's value as rows bind.
         Me.IncidenciasTableAdapter.FillBy(Me.CH2DataSet.Incidencias)
+        UnirCombos(IncidenciasDataGridView)
 
     End Sub
 

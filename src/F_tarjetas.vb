@@ -12,6 +12,7 @@ Public Class F_tarjetas
         ' each id_usuario against the Usuarios ids.
         Me.UsuariosTableAdapter.Fill(Me.CH2DataSet.Usuarios)
         Me.TarjetasTableAdapter.Fill(Me.CH2DataSet.Tarjetas)
+        UnirCombos(TarjetasDataGridView)
 
     End Sub
 

@@ -136,6 +136,8 @@ Partial Public Class F_usuarios
         Me.GroupBox3.BindingContext = Me.BindingContext
         Me.TabControl1.BindingContext = Me.BindingContext
         AddHandler NumericUpDown1.Validating, AddressOf NumeroEscrito
+        UnirCombos(DataGridView1)
+        UnirCombos(DataGridView2)
 
         Select Case 0
             Case 0

@@ -157,7 +157,19 @@ Public Class ListadosTests
         Datos()
         Lista(Carpeta)
         Consulta("UPDATE incidencias SET descripcion = 'Corte', modo = 5 WHERE codigo = 7")
-        Consulta("UPDATE incidencias SET descripcion = 'Montaje', modo = 6 WHERE codigo = 8")
+        Consulta("UPDATE incidencias SET descripcion = 'Montaje' WHERE codigo = 8")
+        ' Montaje becomes a task as the user makes it one: its Modo picked by name in the grid.
+        Dim Incidencias = MyProject.Forms.F_incidencias_ch
+        Incidencias.Show()
+        Dim Rejilla = Incidencias.IncidenciasDataGridView
+        Rejilla.CurrentCell = Rejilla.Rows(8).Cells(Incidencias.DGmodo.Index)
+        Assert.Equal("Sin efecto", Rejilla.CurrentCell.FormattedValue)
+        Rejilla.BeginEdit(False)
+        Dim Modos As ComboBox = Rejilla.EditingControl
+        Modos.SelectedIndex = Modos.FindStringExact("Tarea computable")
+        Rejilla.EndEdit()
+        Assert.Equal(6L, Consulta("SELECT modo FROM incidencias WHERE codigo = 8"))
+        Incidencias.Close()
         Marcaje(2, #3/4/2024 9:30:00 AM#, False, 7)
         Marcaje(2, #3/4/2024 11:00:00 AM#, True, 7)
         Marcaje(2, #3/4/2024 11:00:00 AM#, False, 8)

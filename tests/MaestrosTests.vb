@@ -430,6 +430,7 @@ Public Class MaestrosTests
         Control.TextBox1.Text = "7"
         Control.Button1.PerformClick()
         Assert.Equal(2, Control.TarjetasBindingSource.Count)
+        Assert.Equal("Pérez, Ana", Control.TarjetasDataGridView.Rows(0).Cells(Control.DataGridViewTextBoxColumn2.Index).FormattedValue)
         Control.CheckBox1.Checked = True
         Control.Button1.PerformClick()
         Assert.Equal(1, Control.TarjetasBindingSource.Count)
