@@ -48,6 +48,16 @@ Public Class ListadosTests
         Archivo.WriteXml(IO.Path.Combine(Carpeta, "horas.lsp"), XmlWriteMode.WriteSchema)
     End Sub
 
+    ''' <summary>What the results engine gives for Ana on 04/03/2024.</summary>
+    Private Function ResultadosDelLunes() As CH2DataSet
+        Dim Usuarios As New DataTable
+        Usuarios.Columns.Add("id", GetType(Integer))
+        Usuarios.Rows.Add(1)
+        ResultadosDelLunes = New CH2DataSet
+        ResultadosDelLunes.temp_resultados.Columns.Add("Estado")
+        GenerarResultados(#3/4/2024#, #3/4/2024#, Usuarios, ResultadosDelLunes.temp_resultados, ResultadosDelLunes.Temp_resultados_detalle, New DataTable, 0, Nothing)
+    End Function
+
     ''' <summary>Listados > Listados > the first title, as the user picks it.</summary>
     Private Function AbrirListado(ByVal Principal As Form1) As F_listados
         Principal.ListadosGeneradosToolStripMenuItem1.DropDownItems(0).PerformClick()
@@ -229,12 +239,7 @@ Public Class ListadosTests
         Call New CH2DataSetTableAdapters.tipo_diaTableAdapter().Fill(Tipos)
         For Each Tipo In Tipos.Rows.Cast(Of CH2DataSet.tipo_diaRow)
             Consulta("UPDATE calendarios_dias SET tipo_dia = ?", Tipo.id)
-            Dim Usuarios As New DataTable
-            Usuarios.Columns.Add("id", GetType(Integer))
-            Usuarios.Rows.Add(1)
-            Dim Resultados As New CH2DataSet
-            Resultados.temp_resultados.Columns.Add("Estado")
-            GenerarResultados(#3/4/2024#, #3/4/2024#, Usuarios, Resultados.temp_resultados, Resultados.Temp_resultados_detalle, New DataTable, 0, Nothing)
+            Dim Resultados = ResultadosDelLunes()
             Assert.Contains(Resultados.temp_resultados.Rows(0)("tipo_dia").ToString, {"Lab", "Fes"})
         Next
     End Sub
@@ -247,12 +252,7 @@ Public Class ListadosTests
         Consulta("UPDATE horarios SET Datos = ? WHERE id = 2", "REDONDEOS=15,0,15,0" & vbLf & "NOPRODUCTIVO=20,0,20,30")
         For Each Reales In {False, True}
             MySettings.Default.IsHorasReales = Reales
-            Dim Usuarios As New DataTable
-            Usuarios.Columns.Add("id", GetType(Integer))
-            Usuarios.Rows.Add(1)
-            Dim Resultados As New CH2DataSet
-            Resultados.temp_resultados.Columns.Add("Estado")
-            GenerarResultados(#3/4/2024#, #3/4/2024#, Usuarios, Resultados.temp_resultados, Resultados.Temp_resultados_detalle, New DataTable, 0, Nothing)
+            Dim Resultados = ResultadosDelLunes()
             Dim Franjas = Resultados.Temp_resultados_detalle.Select().Select(Function(r) String.Join(" ", r("entrada"), r("salida"), r("descripcion")))
             Assert.Equal(If(Reales, {"07:52 15:00 HND", "15:00 15:07 HXD", "20:00 20:30 TNP"}, {"08:00 15:00 HND", "15:00 15:15 HXD", "20:00 20:30 TNP"}), Franjas)
         Next
