@@ -54,12 +54,15 @@ Module M_controles
 
     ''' <summary>
     ''' ListChanged of a sorted BindingSource: the current row that an edit moves in the sort stays
-    ''' current. Mono's CurrencyManager keeps the position, and the bound boxes are then written into
-    ''' the row that took its place.
+    ''' current, and the lists bound to it show the new order. Mono's CurrencyManager keeps the
+    ''' position (its lists the old order), and the bound boxes are then written into the row that
+    ''' took its place.
     ''' </summary>
     Public Sub SeguirFilaMovida(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         Dim Origen As BindingSource = sender
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = Origen.Position Then Origen.Position = e.NewIndex
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemMoved OrElse e.OldIndex <> Origen.Position Then Return
+        Origen.ResetBindings(False)
+        Origen.Position = e.NewIndex
     End Sub
 
 End Module

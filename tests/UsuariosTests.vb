@@ -131,6 +131,22 @@ Public Class UsuariosTests
     End Sub
 
     <Fact>
+    Public Sub UnUsuarioQueCambiaDePuestoEnLaListaSigueSiendoElActual()
+        Dim Ficha = Abrir("Ruiz Ana", "Soto Juan")
+        Ficha.ListBox1.SelectedIndex = 1
+        Ficha.Apellido1TextBox.Text = "Alba"
+        Salir(Ficha.Apellido1TextBox)
+        Assert.Equal({"Alba , Juan", "Ruiz, Ana"}, Ficha.ListBox1.Items.Cast(Of Object).Select(Function(i) Ficha.ListBox1.GetItemText(i)))
+        Assert.Equal(0, Ficha.ListBox1.SelectedIndex)
+        ' A card assigned now is Juan's, and Filtrar lists his cards.
+        Ficha.NumericUpDown1.Value = 7
+        Mensajes(Sub() Ficha.Button3.PerformClick(), Respuesta:=DialogResult.Yes)
+        Assert.Equal("Juan", Consulta("SELECT nombre FROM usuarios WHERE id = (SELECT id_usuario FROM tarjetas)"))
+        Assert.Equal(1, Ficha.Temp_TarjetasDataGridView.Rows.Count)
+        Cerrar(Ficha)
+    End Sub
+
+    <Fact>
     Public Sub UnDiaEditadoEnElCalendarioPersonalSeGrabaComoPersonal()
         Dim Ficha = Abrir("García Ana")
         Ficha.TabControl1.SelectedIndex = 1
