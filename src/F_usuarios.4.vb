@@ -15,6 +15,7 @@ Partial Public Class F_usuarios
         Dim rowview1 As DataRowView
         rowview1 = Me.TempcalendarioBindingSource.Current
 
+        If IsNothing(rowview1) Then Return
 
         Dim Fecha_, tipo_dia, id_horario, vacaciones As Object
         Dim id_usuario As Object

@@ -166,6 +166,17 @@ Public Class UsuariosTests
     End Sub
 
     <Fact>
+    Public Sub OtroUsuarioElegidoConDiasListadosNoTerminaElPrograma()
+        Dim Ficha = Abrir("García Ana", "López Luis")
+        Ficha.TabControl1.SelectedIndex = 1
+        Ficha.Button5.PerformClick()
+        Assert.NotEqual(0, Ficha.DataGridView1.Rows.Count)
+        Ficha.ListBox1.SelectedIndex = 1
+        Assert.Equal("Luis", Ficha.NombreTextBox.Text)
+        Cerrar(Ficha)
+    End Sub
+
+    <Fact>
     Public Sub ProgramacionMultipleDelCalendarioDelUsuario()
         Dim Ficha = Abrir("García Ana")
         Ficha.TabControl1.SelectedIndex = 1
