@@ -491,6 +491,9 @@ Partial Public Class F_usuarios
         rowview = Me.UsuariosBindingSource.Current
 
         If rowview.IsNew Then e.Cancel = True
+        ' Under Mono a click on the current cell begins the edit while the button is still down, and
+        ' the message box below takes with it the click that would untick the card.
+        Dim clic_perdido As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Control.MouseButtons <> MouseButtons.None
 
         ' Unchecking an active card needs an end date. After confirmation, the end date is set in
         ' the grid and the click itself unticks the card.
@@ -517,11 +520,25 @@ Partial Public Class F_usuarios
                     Else
                         ' Storing .Date drops any time part of the end date.
                         Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells("DG1_fecha_hasta").Value = fecha2.Date
+                        If clic_perdido Then Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells("DG1_activa").Value = False
                     End If
                 End If
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' A click whose edit CellBeginEdit cancelled leaves the box showing the card's stored state, as
+    ''' Mono's check box cell toggles it all the same.
+    ''' </summary>
+    Private Sub Temp_TarjetasDataGridView_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Temp_TarjetasDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Return
+        Dim celda = Me.Temp_TarjetasDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        If TypeOf celda Is DataGridViewCheckBoxCell AndAlso Not celda.IsInEditMode Then
+            CType(celda, DataGridViewCheckBoxCell).EditingCellValueChanged = False
+            Me.Temp_TarjetasDataGridView.InvalidateCell(celda)
+        End If
     End Sub
 
     ''' <summary>

@@ -121,7 +121,7 @@ Public Class UsuariosTests
                 Llamar(Rejilla, "OnCellContentClick", New DataGridViewCellEventArgs(Rejilla.CurrentCell.ColumnIndex, Fila))
                 Rejilla.EndEdit()
             End Sub, Respuesta:=DialogResult.Yes)
-        Assert.Equal({"Para desactivar esta asignación es necesario especificar el valor en el campo fecha_hasta"}, Desmarcar(1))
+        Assert.Equal({"Para desactivar esta asignación es necesario especificar el valor en el campo fecha_hasta"}, Desmarcar(0))
         Escribir(Rejilla, 0, "DG1_fecha_hasta", "31/03/2026", "DG1_tarjeta")
         Assert.Equal({"¿Desea desactivar la tarjeta 7 y guardar en el histórico la información de la asignación durante el periodo del 01/03/26 al 31/03/26 ?"}, Desmarcar(0))
         Assert.Equal(False, Consulta("SELECT activa FROM tarjetas WHERE tarjeta = 7"))
