@@ -55,7 +55,7 @@ Partial Class F_parametros
         '
         'NumericUpDown1
         '
-        Me.NumericUpDown1.Location = New System.Drawing.Point(220, 84)
+        Me.NumericUpDown1.Location = New System.Drawing.Point(264, 84)
         Me.NumericUpDown1.Maximum = New Decimal(New Integer() {500, 0, 0, 0})
         Me.NumericUpDown1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericUpDown1.Size = New System.Drawing.Size(60, 20)
@@ -64,7 +64,7 @@ Partial Class F_parametros
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(124, 120)
+        Me.Button1.Location = New System.Drawing.Point(168, 120)
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 4
         Me.Button1.Text = "Aceptar"
@@ -72,7 +72,7 @@ Partial Class F_parametros
         'Button2
         '
         Me.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button2.Location = New System.Drawing.Point(205, 120)
+        Me.Button2.Location = New System.Drawing.Point(249, 120)
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 5
         Me.Button2.Text = "Cancelar"
@@ -81,7 +81,7 @@ Partial Class F_parametros
         '
         Me.AcceptButton = Me.Button1
         Me.CancelButton = Me.Button2
-        Me.ClientSize = New System.Drawing.Size(296, 155)
+        Me.ClientSize = New System.Drawing.Size(340, 155)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.CheckBox3)

@@ -53,15 +53,19 @@ Public Class PrincipalTests
     Public Sub LosParametrosSeGuardanEnLaConfiguracion()
         NuevaCarpeta()
         Dim Principal = Arrancar()
+        Dim Tapado As Boolean
         Mensajes(Sub() Principal.ParámetrosToolStripMenuItem.PerformClick(), Dialogo:=
             Sub(Formulario)
                 Dim Parametros As F_parametros = Formulario
+                Tapado = Parametros.Label1.Right > Parametros.NumericUpDown1.Left OrElse Parametros.CheckBox3.Right > Parametros.ClientSize.Width
                 Parametros.CheckBox2.Checked = False
                 Parametros.CheckBox3.Checked = True
                 Parametros.NumericUpDown1.Value = 70
                 Parametros.Button1.PerformClick()
             End Sub)
         Principal.Close()
+        ' Every text and the whole number show.
+        Assert.False(Tapado)
         MySettings.Default.Reload()
         Assert.False(MySettings.Default.IsAusencias)
         Assert.True(MySettings.Default.IsHorasReales)
