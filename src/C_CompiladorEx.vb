@@ -262,10 +262,10 @@ Public Class C_CompiladorEx
                         If IsNumeric(c) Then
                             ConstruyeToken(c)
                         ElseIf c = "." Then
-                            ' The decimal point is stored as a comma. The conversion of Token to
-                            ' Double in FuncionF reads it as intended only where the current
-                            ' culture uses a comma as decimal separator.
-                            ConstruyeToken(",")
+                            ' The decimal point is stored as a point. FuncionF converts Token to
+                            ' Double with the invariant culture, so the current culture does not
+                            ' change how it is read.
+                            ConstruyeToken(".")
                             e = 4
                         ElseIf c = "e" Or c = "E" Then
                             ConstruyeToken("E")
@@ -281,7 +281,7 @@ Public Class C_CompiladorEx
                             ConstruyeToken(c)
                             e = 5
                         Else    ' en esta versión sólo aceptamos decimal si hay parte entera.
-                            ' A point with no digit after it, as in "5.", is stored as "5,0".
+                            ' A point with no digit after it, as in "5.", is stored as "5.0".
                             ConstruyeToken("0")
                             DevuelveCaracter(c)
                             e = 9
@@ -308,6 +308,7 @@ Public Class C_CompiladorEx
                             ConstruyeToken(c)
                             e = 8
                         Else
+                            TokenGuardado = ERR
                             Return ERR
                         End If
 
@@ -317,7 +318,7 @@ Public Class C_CompiladorEx
                                 finished = False
                                 ConstruyeToken(c)
                             Else
-
+                                ConstruyeToken(c)
                             End If
                         Else
                             DevuelveCaracter(c)
@@ -331,6 +332,7 @@ Public Class C_CompiladorEx
                             e = 7
                         Else
                             DevuelveCaracter(c)
+                            TokenGuardado = ERR
                             Return ERR
                         End If
 
@@ -602,11 +604,11 @@ Public Class C_CompiladorEx
         Dim i As Object
 
         If LeerToken() = NUM Then
-            a = Token
+            a = Double.Parse(Token, Globalization.CultureInfo.InvariantCulture)
             AceptarToken()
         ElseIf LeerToken() = RES Then
             AceptarToken()
-            a = -FuncionE()
+            a = -FuncionF()
         ElseIf LeerToken() = ABRE Then
             AceptarToken()
             a = FuncionC()
@@ -631,7 +633,7 @@ Public Class C_CompiladorEx
             ElseIf Token.ToLower = "beta" Then
                 AceptarToken() : Return 2
             ElseIf Token.ToLower = "pi" Then
-                AceptarToken() : Return 3.1415
+                AceptarToken() : Return Math.PI
             ElseIf Not IsNothing(Variables) Then       ' solo si el analizador ha sido iniciado
                 For i = 0 To Variables.Length - 1
                     If Variables(i).nombre.ToLower = Token.ToLower Then

@@ -9,6 +9,9 @@ Public Class FormulasTests
         Dim Valor As Double
         Assert.True(Compilador.CalculaDouble("(HN + HX) / 60 * PRECIOA", Valor))
         Assert.Equal(106.25, Valor)
+        ' A leading minus takes only the first operand.
+        Assert.True(Compilador.CalculaDouble("-HX + HN", Valor))
+        Assert.Equal(450, Valor)
     End Sub
 
     <Fact>
