@@ -126,7 +126,7 @@ Public Class C_Franjas
         ' The previous bands are dropped first. If RE has no set minute, Franjas stays Nothing and
         ' Count returns -1.
         Franjas = Nothing
-        For I = 0 To UBound(RE) - 1
+        For I = 0 To UBound(RE)
             Select Case Estado
                 Case Is <> 1
                     If RE(I) = 1 Then
@@ -155,13 +155,13 @@ Public Class C_Franjas
     ''' </summary>
     Public Sub F_NOT(ByRef franjas1)
         If IsNothing(franjas1) Then
-            ReDim Preserve Franjas(0)
+            ReDim Franjas(0)
             Franjas(0).Inicio = FechaProceso_.AddMinutes(0)
             Franjas(0).Final = FechaProceso_.AddMinutes(2160)
             Franjas(0).Tiempo = DateDiff(DateInterval.Minute, Franjas(0).Inicio, Franjas(0).Final)
         Else
             F_INICIALIZAR(franjas1)
-            For I As Object = 0 To 2160
+            For I As Object = 0 To 2159
                 If M2(I) <> 1 Then
                     RE(I) = 1
                 End If
@@ -229,6 +229,8 @@ Public Class C_Franjas
     Public Sub F_AND(ByRef franjas1)
         FranjasReales = 0
         Dim A As Object
+        ' Sets FranjasReales to 1 when franjas1 carries real times; the operands are loaded next.
+        F_INICIALIZAR(franjas1, Nothing)
         F_INICIALIZAR(franjas1)
         For I As Object = 0 To UBound(M1)
             If M1(I) = 1 And M2(I) = 1 Then
