@@ -58,7 +58,7 @@ Public Class F_calendarios
             ' Only the new row is written; other pending changes in Calendarios stay pending.
             Me.CalendariosTableAdapter.Update(MiRow)
             Dim P As Object = CalendariosBindingSource.Find("id", MiRow.Item("id"))
-            If P > 0 Then
+            If P >= 0 Then
                 CalendariosBindingSource.Position = P
             End If
         Catch ex As Exception
@@ -138,16 +138,19 @@ Public Class F_calendarios
             Me.CH2DataSet.Temp_calendario.AcceptChanges()
         Finally
             If Not IsNothing(cn) Then cn.Dispose()
+            Me.Cursor = Cursors.Default
         End Try
-        Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' The button stays disabled while the days load, so a second click cannot start another
         ' load.
         Button5.Enabled = False
-        SeleccionarDiasCalendario()
-        Button5.Enabled = True
+        Try
+            SeleccionarDiasCalendario()
+        Finally
+            Button5.Enabled = True
+        End Try
     End Sub
 
     Private Sub CalendariosBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendariosBindingSource.CurrentChanged
@@ -238,7 +241,13 @@ Public Class F_calendarios
             Dim MiRow As DataRow = CalendariosBindingSource.Current.Row
             Dim QueryString As String = "SELECT count(*) FROM grupos WHERE id_calendario=?"
             Dim Result As Object = 0
-            SendSQL(My.Settings.CH2ConnectionString, QueryString, 1, Result, MiRow("id"))
+            Try
+                SendSQL(My.Settings.CH2ConnectionString, QueryString, 1, Result, MiRow("id"))
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             ' The group check runs before RemoveCurrent, so a refused calendar stays in the list
             ' untouched.
             If Val(Result) > 0 Then
@@ -250,6 +259,7 @@ Public Class F_calendarios
                 ' Only this deleted row is sent, so other pending edits stay unsaved.
                 Me.CalendariosTableAdapter.Update(MiRow)
             Catch ex As Exception
+                MiRow.RejectChanges()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
