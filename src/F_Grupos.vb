@@ -68,7 +68,13 @@ Public Class F_Grupos
             Dim query = "SELECT count(*) FROM usuarios WHERE id_grupo=?"
 
             Dim result = 0
-            SendSQL(My.Settings.CH2ConnectionString, query, 1, result, DRV.Item("id"))
+            Try
+                SendSQL(My.Settings.CH2ConnectionString, query, 1, result, DRV.Item("id"))
+            Catch exc As Exception
+                Cursor = Cursors.Default
+                MsgBox(exc.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
 
 
             If Val(result) > 0 Then
@@ -84,6 +90,7 @@ Public Class F_Grupos
                 ' the user saves them.
                 GruposTableAdapter.Update(DRV.Row)
             Catch exc As Exception
+                DRV.Row.RejectChanges()
                 MsgBox(exc.Message, MsgBoxStyle.Critical)
             End Try
 
