@@ -76,7 +76,13 @@ Public Class F_categorias
             Dim query
             query = "SELECT count(*) FROM usuarios WHERE id_categoria=?"
             Dim res As Object = 0
-            SendSQL(My.Settings.CH2ConnectionString, query, 1, res, cat("id"))
+            Try
+                SendSQL(My.Settings.CH2ConnectionString, query, 1, res, cat("id"))
+            Catch ex As Exception
+                Me.Cursor = Cursors.Default
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             ' The count arrives as Object. Zero means no user references this category.
             If Val(res) > 0 Then
                 MsgBox("Este registro no se puede eliminar, está relacionado a uno/varios usuarios.", MsgBoxStyle.Exclamation)
@@ -90,6 +96,7 @@ Public Class F_categorias
                     ' stay unsaved.
                     Me.CategoriasTableAdapter.Update(cat.Row)
                 Catch ex As Exception
+                    cat.Row.RejectChanges()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
 
