@@ -108,6 +108,7 @@ Public Class F_editar_listados
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Modificado = True
         ' Unchecking is lost: the items go back to the available list as plain entries.
         For I = 0 To ListBox4.Items.Count - 1
             ListBox3.Items.Add(ListBox4.Items(I))
@@ -132,13 +133,15 @@ Public Class F_editar_listados
         openFileDialog1.CheckPathExists = True
         openFileDialog1.DereferenceLinks = True
 
-        ' A failed read is swallowed without a message.
+        ' A failed read is reported and the form starts a new layout.
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
             Try
                 Call LeerLista(openFileDialog1.FileName)
                 ' Modificado is reset only when the whole read succeeds.
                 Modificado = False
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Call NuevaLista()
             Finally
 
             End Try
