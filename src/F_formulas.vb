@@ -70,7 +70,8 @@ Public Class F_formulas
 
 
     Private Sub FormulasBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormulasBindingNavigatorSaveItem.Click
-        ' Saving does nothing unless the last name validation passed.
+        ' Saving does nothing unless the name validation passes.
+        Me.ValidateChildren()
         If B_registro_validado Then
             Me.Validate()
             Me.FormulasBindingSource.EndEdit()
@@ -135,7 +136,7 @@ Public Class F_formulas
                 For j = 0 To Me.CH2DataSet.formulas.Rows.Count - 1
                     ' The current record is skipped by id so that its own unchanged name is not
                     ' reported as a duplicate.
-                    If cadena.ToString.Trim = Me.CH2DataSet.formulas.Rows.Item(j).Item("Nombre_Hora").ToString.Trim And Me.CH2DataSet.formulas.Rows.Item(j).Item("id") <> Me.FormulasBindingSource.Current.Row.Item("id") Then
+                    If Me.CH2DataSet.formulas.Rows.Item(j).RowState <> DataRowState.Deleted AndAlso (cadena.ToString.Trim = UCase(Me.CH2DataSet.formulas.Rows.Item(j).Item("Nombre_Hora").ToString.Trim) And Me.CH2DataSet.formulas.Rows.Item(j).Item("id") <> Me.FormulasBindingSource.Current.Row.Item("id")) Then
                         e.Cancel = True
                         MsgBox("El nombre no puede estar duplicado.", MsgBoxStyle.Critical)
                         Me.Nombre_horaTextBox.Focus()
