@@ -220,7 +220,7 @@ Public Class F_horarios
             Me.HorariosTableAdapter.Update(dr_NewHorRow)
             Dim nueva As Object
             nueva = Me.HorariosBindingSource.Find("id", dr_NewHorRow("id"))
-            If nueva > 0 Then HorariosBindingSource.Position = nueva
+            If nueva >= 0 Then HorariosBindingSource.Position = nueva
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -262,7 +262,13 @@ Public Class F_horarios
         Dim myView As DataRowView = HorariosBindingSource.Current
         Dim ssql As Object = "SELECT count(*) FROM calendarios_dias WHERE id_horario=?"
         Dim resu As Object = 0
-        SendSQL(My.Settings.CH2ConnectionString, ssql, 1, resu, myView("id"))
+        Try
+            SendSQL(My.Settings.CH2ConnectionString, ssql, 1, resu, myView("id"))
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
 
         ' A schedule used by any day in calendarios_dias is never removed, locally or in the
         ' database.
@@ -277,6 +283,7 @@ Public Class F_horarios
         Try
             Me.HorariosTableAdapter.Update(myView.Row)
         Catch ex As Exception
+            myView.Row.RejectChanges()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
