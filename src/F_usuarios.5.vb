@@ -317,7 +317,7 @@ Partial Public Class F_usuarios
 
             ' Find returns -1 when the id isn't in the list, and then the position is left
             ' unchanged.
-            If Fila_id_ > 0 Then Usuarios_ContratosBindingSource.Position = Fila_id_
+            If Fila_id_ >= 0 Then Usuarios_ContratosBindingSource.Position = Fila_id_
 
 
         Catch ex As Exception
