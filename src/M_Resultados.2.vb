@@ -649,7 +649,7 @@ Partial Module M_resultados
                     Franjas_Incidencias.Add(Franjas_Ausencias.Franjas(i).Inicio, Franjas_Ausencias.Franjas(i).Final, Franjas_Ausencias.Franjas(i).Tag)
                     Franjas_Ausencias.Franjas(i).Eliminado = True
                 Next
-                existe_incidencia_tipo_otro(cod_inc_larga) = 1
+                If cod_inc_larga <= 99 Then existe_incidencia_tipo_otro(cod_inc_larga) = 1
             End If
         End If
 
