@@ -41,7 +41,7 @@ Module  M_asignaciones
                     "FROM tarjetas WHERE  " & _
                     " tarjeta = " & Tarjeta.ToString & _
                     " AND   Activa = False" & _
-                    " AND   Fecha_hasta >= #" & Format(Fecha_desde, "MM/dd/yy") & "#"
+                    " AND   Fecha_hasta >= #" & Format(Fecha_desde, "MM/dd/yyyy") & "#"
             command_verificacion.CommandText = Sql
             linea = command_verificacion.ExecuteScalar()
 
@@ -87,7 +87,7 @@ Module  M_asignaciones
                     "FROM tarjetas WHERE  " & _
                     " tarjeta = " & Tarjeta.ToString & _
                     " AND   Activa = False" & _
-                    " AND   Fecha_hasta >= #" & Format(Fecha_desde, "MM/dd/yy") & _
+                    " AND   Fecha_hasta >= #" & Format(Fecha_desde, "MM/dd/yyyy") & _
                     "# AND   id <> " & ID.ToString()
             command_verificacion.CommandText = Sql
             linea = command_verificacion.ExecuteScalar()
@@ -116,9 +116,12 @@ Module  M_asignaciones
 
             'insertamos el usuario
             Sql = "INSERT INTO tarjetas(id_usuario, tipo, tarjeta, fecha_desde,fecha_hasta,Activa) " & _
-                   " VALUES (" & id_usuario.ToString & ", 1,  " & Tarjeta.ToString & ", #" & Format(Fecha_desde, "MM/dd/yy") & "#, NULL, true )"
+                   " VALUES (" & id_usuario.ToString & ", 1,  " & Tarjeta.ToString & ", #" & Format(Fecha_desde, "MM/dd/yyyy") & "#, NULL, true )"
             command_verificacion.CommandText = Sql
             command_verificacion.ExecuteNonQuery()
+
+            command_verificacion.CommandText = "SELECT @@IDENTITY"
+            ID = CInt(command_verificacion.ExecuteScalar())
 
         End Using
         Return True
@@ -138,15 +141,15 @@ Module  M_asignaciones
             If Fecha_hasta.ToString = "" Then 'actualizamos el usuario
                 Sql = "UPDATE tarjetas SET " & _
                         " tarjeta = " & Tarjeta.ToString & _
-                        ",  fecha_desde = #" & Format(Fecha_desde, "MM/dd/yy") & "#" & _
+                        ",  fecha_desde = #" & Format(Fecha_desde, "MM/dd/yyyy") & "#" & _
                         ",   " & _
                         " activa= " & activa.ToString & _
                         "  WHERE id = " & id.ToString
             Else
                 Sql = "UPDATE tarjetas SET " & _
                     " tarjeta = " & Tarjeta.ToString & _
-                    ",  fecha_desde = #" & Format(Fecha_desde, "MM/dd/yy") & "#" & _
-                    ",  fecha_hasta = #" & Format(Fecha_hasta, "MM/dd/yy") & "#" & _
+                    ",  fecha_desde = #" & Format(Fecha_desde, "MM/dd/yyyy") & "#" & _
+                    ",  fecha_hasta = #" & Format(Fecha_hasta, "MM/dd/yyyy") & "#" & _
                     ", " & _
                     " activa= " & activa.ToString & _
                     "  WHERE id = " & id.ToString

@@ -111,8 +111,10 @@ Public Class UsuariosTests
         Ficha.DateTimePicker1.Value = #3/1/2026#
         Ficha.NumericUpDown1.Value = 7
         Assert.Equal({"¿Desea añadir la asignación de la tarjeta 7 a partir de la fecha 01/03/26 al usuario actual?"}, Mensajes(Sub() Ficha.Button3.PerformClick(), Respuesta:=DialogResult.Yes))
+        Ficha.DateTimePicker1.Value = #3/1/2030#
         Ficha.NumericUpDown1.Value = 8
         Mensajes(Sub() Ficha.Button3.PerformClick(), Respuesta:=DialogResult.Yes)
+        Assert.Equal(#3/1/2030#, Consulta("SELECT fecha_desde FROM tarjetas WHERE tarjeta = 8"))
         Dim Rejilla = Ficha.Temp_TarjetasDataGridView
         Assert.Equal(2, Rejilla.Rows.Count)
         Dim Desmarcar = Function(Fila As Integer) Mensajes(
