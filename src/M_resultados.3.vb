@@ -115,10 +115,11 @@ Partial Module M_resultados
         ' incidence is labour, and a lone exit takes its entry from a preceding complete pair
         ' whose exit incidence is labour. Because the For bound is evaluated once, slots appended
         ' in this loop are never revisited by it.
+        Dim ultimo_marcaje As Integer = UBound(marcajes, 1)
         For i = 0 To UBound(marcajes, 1)
             Select Case marcajes(i).Estado
                 Case 1
-                    If i < UBound(marcajes, 1) Then
+                    If i < ultimo_marcaje Then
                         If (marcajes(i + 1).Estado = 1 Or marcajes(i + 1).Estado = 3) And IsIncidenciaLaboral(Connection, marcajes(i).IncidenciaEntrada) Then
                             marcajes(i).Fsalida = marcajes(i + 1).Fentrada
                             marcajes(i).IncidenciaSalida = marcajes(i).IncidenciaEntrada
@@ -140,7 +141,7 @@ Partial Module M_resultados
                         End If
                     End If
                 Case 3
-                    If i < UBound(marcajes, 1) Then
+                    If i < ultimo_marcaje Then
                         If IsIncidenciaLaboral(Connection, marcajes(i).IncidenciaSalida) Then
                             If marcajes(i).Estado = 3 And IsIncidenciaLaboral(Connection, marcajes(i).IncidenciaSalida) And marcajes(i + 1).Estado = 3 Then
                                 ' Between two complete pairs, when the first exits with a labour
