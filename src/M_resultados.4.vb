@@ -181,6 +181,7 @@ Partial Module M_resultados
             myReaderSeleccionarMarcajes = CommandSeleccionarMarcajes.ExecuteReader()
             ' Reset for each card so every card gets its own first-punch check.
             EstePrimeroEntrada = False
+            Dim FilasAntes As Integer = DTable.Rows.Count
 
             ' The first-punch check relies on the ORDER BY FechaHora, id order, with id settling
             ' equal times.
@@ -224,7 +225,7 @@ Partial Module M_resultados
             End While
             myReaderSeleccionarMarcajes.Close()
             'gestion Salidas al siguiente dia
-            If DTable.Rows.Count > 0 Then
+            If DTable.Rows.Count > FilasAntes Then
                 FEntrada = DTable.Rows(DTable.Rows.Count - 1)("FechaHora")
                 ES = DTable.Rows(DTable.Rows.Count - 1)("Entrada_salida")
                 NTarjeta = myReader("tarjeta")
