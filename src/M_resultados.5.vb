@@ -219,8 +219,11 @@ Partial Module M_resultados
         cmd.Parameters.AddWithValue("?", codigo)
         Dr = cmd.ExecuteReader
         ' The result is 0 when the code is not found.
-        If Dr.Read Then Return Dr("Tipo")
-        Return 0
+        Dim Devuelve As Object = 0
+        If Dr.Read Then Devuelve = Dr("Tipo")
+        Dr.Close()
+        cmd.Dispose()
+        Return Devuelve
     End Function
 
     Public Function DevuelveHorasContrato_(ByRef Connection As Object, ByVal id_usuario As Object, ByVal Fecha As Object) As Integer
@@ -302,10 +305,14 @@ Partial Module M_resultados
                     TotalDias = TotalDias + ((dias * Horas_mensuales(Indice)) / nDias)
                 Else
                     If FechaDesde >= Fecha_inicio(Indice) And FechaDesde <= Fecha_final(Indice) And FechaHasta >= Fecha_inicio(Indice) And FechaHasta <= Fecha_final(Indice) Then
-                        ' When the whole period lies inside one contract, the full monthly hours
-                        ' are taken with no proration. They replace the running total instead of
-                        ' being added to it.
-                        TotalDias = Horas_mensuales(Indice)
+                        ' When the whole period is a full month inside one contract, the full monthly
+                        ' hours are taken and replace the running total. A shorter period is prorated.
+                        If MesCompleto1 Then
+                            TotalDias = Horas_mensuales(Indice)
+                        Else
+                            dias = DateDiff(DateInterval.Day, FechaDesde, FechaHasta) + 1
+                            TotalDias = TotalDias + ((dias * Horas_mensuales(Indice)) / nDias)
+                        End If
                     Else
                         If FechaDesde >= Fecha_inicio(Indice) And FechaDesde <= Fecha_final(Indice) And FechaHasta > Fecha_final(Indice) Then
                             dias = DateDiff(DateInterval.Day, FechaDesde, Fecha_final(Indice)) + 1
@@ -324,9 +331,8 @@ Partial Module M_resultados
     Private Function MesCompleto(ByVal FechaDesde As DateTime, ByVal FechaHasta As DateTime) As Boolean
         Dim nDias As Integer
         nDias = DateTime.DaysInMonth(FechaDesde.Year, FechaDesde.Month)
-        ' This is true only for the 1st through the last day of FechaDesde's month. The years of
-        ' the two dates are not compared.
-        If FechaDesde.Date.Day = 1 And FechaHasta.Date.Day = nDias And FechaDesde.Date.Month = FechaHasta.Date.Month Then
+        ' This is true only for the 1st through the last day of FechaDesde's month.
+        If FechaDesde.Date.Day = 1 And FechaHasta.Date.Day = nDias And FechaDesde.Date.Month = FechaHasta.Date.Month And FechaDesde.Date.Year = FechaHasta.Date.Year Then
             Return True
         Else
             Return False
@@ -389,13 +395,16 @@ Partial Module M_resultados
         Dr = cmd.ExecuteReader
         ' When no row matches, Nombre, Tipo and Tiempo are left unchanged and the function returns
         ' False.
+        Dim Encontrado As Boolean = False
         If Dr.Read Then
             Nombre = Dr("Descripcion").ToString.Trim
             Tipo = Dr("Modo")
             Tiempo = Dr("Tiempo")
-            Return True
+            Encontrado = True
         End If
-        Return False
+        Dr.Close()
+        cmd.Dispose()
+        Return Encontrado
     End Function
 
     Private Function SeleccionarIncidenciaTipo_(ByRef Connection As Object, ByVal Codigo As Object) As Integer
@@ -408,12 +417,15 @@ Partial Module M_resultados
         cmd = New OleDbCommand(sql, Connection)
         cmd.Parameters.AddWithValue("?", Codigo)
         Dr = cmd.ExecuteReader
+        Dim Devuelve As Integer = 0
         If Dr.Read Then
             ' This returns the Modo column, while DevuelveTipoIncidencia_ returns the Tipo column
             ' of the same table.
-            Return Dr("Modo")
+            Devuelve = Dr("Modo")
         End If
-        Return 0
+        Dr.Close()
+        cmd.Dispose()
+        Return Devuelve
     End Function
     Private Function DstrHora24H(ByVal min As Object) As String
         'Devuelve la hora en formato hh:mm
