@@ -202,7 +202,7 @@ Partial Module M_resultados
                 ValidarFormula = True
             Else
                 Mensaje = "Error, la fórmula no es correcta."
-                ValidarFormula = True
+                ValidarFormula = False
             End If
         Catch ex As Exception
             Mensaje = ex.Message
@@ -380,7 +380,7 @@ Partial Module M_resultados
                         Parejas(i).Fentrada = Fecha.AddMinutes(mvalor)
                         ' tiempo is recomputed after each side changes, so after both roundings it
                         ' reflects both new marks.
-                        Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fsalida, Parejas(i).Fentrada)
+                        Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fentrada, Parejas(i).Fsalida)
 
                     End If
 
@@ -405,7 +405,7 @@ Partial Module M_resultados
                         End If
 
                         Parejas(i).Fsalida = Fecha.AddMinutes(mvalor)
-                        Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fsalida, Parejas(i).Fentrada)
+                        Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fentrada, Parejas(i).Fsalida)
 
                     End If
 
@@ -460,7 +460,7 @@ Partial Module M_resultados
 
 
                     Parejas(i).Fentrada = Fecha.AddMinutes(valor)
-                    Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fsalida, Parejas(i).Fentrada)
+                    Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fentrada, Parejas(i).Fsalida)
                 End If
 
 
@@ -481,7 +481,7 @@ Partial Module M_resultados
                     End If
 
                     Parejas(i).Fsalida = Fecha.AddMinutes(valor)
-                    Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fsalida, Parejas(i).Fentrada)
+                    Parejas(i).tiempo = DateDiff(DateInterval.Minute, Parejas(i).Fentrada, Parejas(i).Fsalida)
                 End If
 
             End If
