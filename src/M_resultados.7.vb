@@ -62,7 +62,7 @@ Partial Friend Module M_resultados
                     Parejas(I).Fentrada = Fecha.AddMinutes(RestoE)
                     ' tiempo is recomputed after each end moves, so it reflects both ends when
                     ' both are rounded.
-                    Parejas(I).tiempo = DateDiff(DateInterval.Minute, Parejas(I).Fsalida, Parejas(I).Fentrada)
+                    Parejas(I).tiempo = DateDiff(DateInterval.Minute, Parejas(I).Fentrada, Parejas(I).Fsalida)
                 End If
                 ' The exit follows the same rule with its own step and trigger.
                 If Redondeo_s <> 0 AndAlso ((y < hDE) Or (y > hDS And y < hTE) Or (y > hTS)) Then
@@ -75,7 +75,7 @@ Partial Friend Module M_resultados
                         RestoS = -(Int(-(y / Redondeo_s))) * Redondeo_s
                     End If
                     Parejas(I).Fsalida = Fecha.AddMinutes(RestoS)
-                    Parejas(I).tiempo = DateDiff(DateInterval.Minute, Parejas(I).Fsalida, Parejas(I).Fentrada)
+                    Parejas(I).tiempo = DateDiff(DateInterval.Minute, Parejas(I).Fentrada, Parejas(I).Fsalida)
                 End If
             End If
         Next
@@ -227,8 +227,10 @@ Partial Friend Module M_resultados
                 ' Si el marcaje es del día anterior y la hora es mayor de las 12.00 salimos y llegamos a finde mes de hacer los cálculos
                 If (datereaderMarcajes("entrada_salida") = 0) And _
                 (DateDiff(DateInterval.Hour, CDate(datereaderMarcajes("FechaHora")), Fecha) < 12) Then
+                    datereaderMarcajes.Close()
                     Return True
                 Else
+                    datereaderMarcajes.Close()
                     Return False
                 End If
             End If
@@ -265,8 +267,10 @@ Partial Friend Module M_resultados
                 ' Si el marcaje es del día anterior y la hora es mayor de las 12.00 salimos y llegamos a finde mes de hacer los cálculos
                 If (datereaderMarcajes("entrada_salida") = 0) And _
                 (DateDiff(DateInterval.Hour, CDate(datereaderMarcajes("FechaHora")), Fecha) < 12) Then
+                    datereaderMarcajes.Close()
                     Return True
                 Else
+                    datereaderMarcajes.Close()
                     Return False
                 End If
             End If
