@@ -184,7 +184,7 @@ temp:
         ev.Graphics.DrawString(texto, printFontPagina, Brushes.Black, XJA, YP, New StringFormat)
 
 
-        If Row < DataGridViewRef.Rows.Count - 1 Then
+        If Row < DataGridViewRef.Rows.Count Then
             ev.HasMorePages = True
         Else
             ev.HasMorePages = False
