@@ -250,7 +250,7 @@ Public Class Printer2n
                     yPos = yPos + printFontBold.GetHeight(ev.Graphics)
                     str = Dtext(ev, Maestro.Campos(j).width, Maestro.Campos(j).header_name, printFontBold)
                     ev.Graphics.DrawString(str, printFontBold, Brushes.Black, LeftMargin, yPos, New StringFormat())
-                    If IsNothing(Maestro.DataViewRef(i).Item(Maestro.Campos(j).db_name)) Then
+                    If IsNothing(Maestro.DataViewRef(i).Item(Maestro.Campos(j).db_name)) OrElse IsDBNull(Maestro.DataViewRef(i).Item(Maestro.Campos(j).db_name)) Then
                         str = ""
                     Else
                         If Not IsNothing(Maestro.Campos(j).DataTableField) Then
@@ -325,9 +325,9 @@ Public Class Printer2n
                 '------------------------------------------------------------------------------------------------------
                 For j = Registro.DetalleFilaBD To Detalle.DataViewRef.Count - 1
 
-                    ' Space for three lines is reserved so a row is not printed where its subtotal
-                    ' line cannot follow.
-                    X = printFont.GetHeight(ev.Graphics) * 3
+                    ' Space for the row line plus its subtotal block is reserved so a row is not
+                    ' printed where its subtotal line cannot follow.
+                    X = printFont.GetHeight(ev.Graphics) + printFontBold.GetHeight(ev.Graphics) * 3
                     If yPos + X > MaxHeight Then
                         Registro.Seccion = 2
                         Registro.MaestroFilaBD = i
@@ -363,7 +363,7 @@ Public Class Printer2n
                         For k = 0 To UBound(Detalle.Campos)
                             If ImprimirDetalles Then
                                 If Detalle.Campos(k).Visible Then
-                                    If IsNothing(Detalle.DataViewRef.Item(j).Item(Detalle.Campos(k).db_name)) Then
+                                    If IsNothing(Detalle.DataViewRef.Item(j).Item(Detalle.Campos(k).db_name)) OrElse IsDBNull(Detalle.DataViewRef.Item(j).Item(Detalle.Campos(k).db_name)) Then
                                         str = ""
                                     Else
                                         If Not IsNothing(Detalle.Campos(k).DataTableField) Then
@@ -397,10 +397,11 @@ Public Class Printer2n
                             ' TipoCierre 1 and 2 require a "Fecha" column in the detail rows that
                             ' converts to Date.
                             Dim fechaX As Date = Detalle.DataViewRef(j).Item("Fecha")
-                            ' Weekly blocks run Monday to Sunday. The last row also closes a
-                            ' block, so a trailing partial week still gets a subtotal.
+                            ' Weekly blocks run Monday to Sunday. The last row, or a row whose
+                            ' next row falls in a later week, also closes a block.
                             If fechaX.DayOfWeek = DayOfWeek.Sunday _
-                            Or j = Detalle.DataViewRef.Count - 1 Then
+                            OrElse j = Detalle.DataViewRef.Count - 1 _
+                            OrElse CDate(Detalle.DataViewRef(j + 1).Item("Fecha")).Date > fechaX.Date.AddDays((7 - CInt(fechaX.DayOfWeek)) Mod 7) Then
 
                                 Dim tmpFechaD As Date = fechaX
                                 ' DateSerial with day minus one rolls back across month
@@ -421,9 +422,11 @@ Public Class Printer2n
                             ' Cesion Mensual
                             Dim fechaX As Date = Detalle.DataViewRef(j).Item("Fecha")
                             Dim diasM As Integer = DateTime.DaysInMonth(fechaX.Year, fechaX.Month)
-                            ' Subtotals close only on a row dated the last day of its month. Until
-                            ' such a row appears, Totales keeps accumulating across rows.
-                            If fechaX.Day = diasM Then
+                            ' Subtotals close on a row dated the last day of its month, on the last
+                            ' row, or when the next row falls in a later month.
+                            If fechaX.Day = diasM _
+                            OrElse j = Detalle.DataViewRef.Count - 1 _
+                            OrElse CDate(Detalle.DataViewRef(j + 1).Item("Fecha")).Date > DateSerial(fechaX.Year, fechaX.Month, diasM) Then
                                 Dim tmpFechaD As Date
                                 If (Fecha_desde < DateSerial(fechaX.Year, fechaX.Month, 1)) Then
                                     tmpFechaD = DateSerial(fechaX.Year, fechaX.Month, 1)
@@ -562,7 +565,7 @@ Public Class Printer2n
             DiasMes = DateTime.DaysInMonth(Fecha_desde.Year, Fecha_desde.Month)
             ' _MES is 1 only when the report range is one full calendar month. For example, day 1
             ' to day 30 of a 30-day month gives 1, and day 2 to day 30 gives 0.
-            If Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = DiasMes Then
+            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = DiasMes Then
                 ArbolX.Add("_MES", 1)
             Else
                 ArbolX.Add("_MES", 0)

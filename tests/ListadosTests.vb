@@ -130,8 +130,11 @@ Public Class ListadosTests
             Listado.DateTimePicker1.Value = #3/4/2024#
             Listado.DateTimePicker2.Value = #3/5/2024#
             Listado.ComboBoxTipoListado.SelectedIndex = Tipo
+            ' Monthly subtotals: the range ends mid-month, and its last day closes the month.
+            Listado.ComboBox3.SelectedIndex = 2
             Listado.Button1.PerformClick()
             Dim Listada = Impresora()
+            Assert.Equal(255.0F, Listada.TotalesMaestro(5))
             Assert.Equal(If(Tipo = 0, "PrinterMarcajes2", "Printer2n"), Listada.GetType.Name)
             Assert.Equal(Tipo <> 2, Listada.ImprimirDetalles)
             Assert.Equal("HORAS (04/03/24 - 05/03/24)", Listada.Titulo)
