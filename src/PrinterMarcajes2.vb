@@ -315,10 +315,10 @@ Public Class PrinterMarcajes2
 
                 ' The master key goes unquoted into the filter expression; a numeric key 42 gives
                 ' "<detail field>=42". The filter stays set on the detail view afterwards.
-                Detalle.DataViewRef.RowFilter = Maestro.NombreCampoRelacionDetalle & "=" & Maestro.DataTableRef.Rows(fila_tablaBD)(Maestro.NombreCampoRelacionMaestro).ToString
+                Detalle.DataViewRef.RowFilter = Maestro.NombreCampoRelacionDetalle & "=" & Maestro.DataViewRef(fila_tablaBD).Item(Maestro.NombreCampoRelacionMaestro).ToString
                 ' Used when each subtotal is closed to fetch this employee's contract hours and
                 ' prices.
-                ID_usuario = Maestro.DataTableRef.Rows(fila_tablaBD).Item(Maestro.NombreCampoRelacionMaestro)
+                ID_usuario = Maestro.DataViewRef(fila_tablaBD).Item(Maestro.NombreCampoRelacionMaestro)
 
                 'Ordenamos el DataTable para mostrarlo
                 '-------------------------------------
@@ -652,9 +652,9 @@ Public Class PrinterMarcajes2
                             Dim Fecha_temp_numdias As Integer
                             Fecha_temp = Detalle.DataViewRef(row).Item("Fecha")
                             Fecha_temp_numdias = Date.DaysInMonth(Fecha_temp.Year, Fecha_temp.Month)
-                            ' A month closes only on a row dated that month's last day. Unlike the
-                            ' weekly case, the employee's last row does not close it.
-                            If Fecha_temp.Day = Fecha_temp_numdias Then
+                            ' A month closes on a row dated that month's last day or on the
+                            ' employee's last row, as in the weekly case.
+                            If Fecha_temp.Day = Fecha_temp_numdias Or row = Detalle.DataViewRef.Count - 1 Then
                                 Dim Fecha_temp2 As Date
 
                                 ' The label starts at the report start when that date falls inside
@@ -816,9 +816,9 @@ Public Class PrinterMarcajes2
             'Añadimos el numero de dias del mes (tricky)
             Dim ndias As Integer = Date.DaysInMonth(Fecha_desde.Year, Fecha_desde.Month)
             'añadimos un booleano que hemos pasado por todos los dias existentes en un mes
-            If Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = ndias Then
+            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = ndias Then
                 ' _MES is 1 only when the report range runs from day 1 to the last day of the same
-                ' month number. Like the contract hours, it describes the report range, not the
+                ' month. Like the contract hours, it describes the report range, not the
                 ' subtotal's dates.
                 Compilador.Add("_MES", 1)
             Else
