@@ -183,7 +183,7 @@ Public Class PrinterProduccion
         Dim yPos As Single = 0, LeftMargin As Single, TopMargin As Single
         Dim iPos As Single = 0, iPosX As Single = 0
         Dim wsng As Single = 0, MaxHeight As Single
-        Dim BolRegMayorCero As Boolean = False
+        Static BolRegMayorCero As Boolean = False
         ' 330 is the combined width of the five fixed clock columns (50+50+50+60+120). Adding it
         ' to the summed field widths lines totals up under their detail columns.
         Dim xOffset = 330
@@ -222,6 +222,7 @@ Public Class PrinterProduccion
             ' m_Titulo fixes where the body starts, whatever height the title lines took.
             yPos = TopMargin + m_Titulo
             Registro.Seccion = 1
+            BolRegMayorCero = False
 
             For k = 0 To UBound(Detalle.Campos)
                 If Detalle.Campos(k).CalculaTotal = True Then
@@ -489,7 +490,7 @@ Public Class PrinterProduccion
                                 ev.Graphics.DrawRectangle(Pens.Silver, LeftMargin + iPos, yPos, 50, printFont.GetHeight(ev.Graphics))
                                 iPos += 50
 
-                                footer = Dtext(ev, 80, dataView1(n3).Item("SubCodigo"), printFont)
+                                footer = Dtext(ev, 60, dataView1(n3).Item("SubCodigo"), printFont)
                                 ev.Graphics.DrawString(footer, printFont, Brushes.Black, LeftMargin + iPos, yPos, New StringFormat())
                                 ev.Graphics.DrawRectangle(Pens.Silver, LeftMargin + iPos, yPos, 60, printFont.GetHeight(ev.Graphics))
                                 iPos += 60
@@ -638,7 +639,7 @@ Public Class PrinterProduccion
                             dfecha = Detalle.DataViewRef(n1).Item("Fecha")
                             Dias = DateTime.DaysInMonth(dfecha.Year, dfecha.Month)
 
-                            If dfecha.Day = Dias Then
+                            If (dfecha.Day = Dias) Or (n1 = Detalle.DataViewRef.Count - 1) Then
                                 Dim Fecha1 As Date
 
                                 If Fecha_desde < DateSerial(dfecha.Year, dfecha.Month, 1) Then
@@ -648,7 +649,7 @@ Public Class PrinterProduccion
                                 End If
 
 
-                                ImprimirResultadosRegMaestro(xOffset, yPos, ev, N, n1, MaxHeight, LeftMargin, Fecha1, DateSerial(dfecha.Year, dfecha.Month, Dias))
+                                ImprimirResultadosRegMaestro(xOffset, yPos, ev, N, n1, MaxHeight, LeftMargin, Fecha1, dfecha)
 
                                 For k = 0 To UBound(Detalle.Campos)
                                     Totales(k) = 0
@@ -787,9 +788,9 @@ Public Class PrinterProduccion
 
             NumerosMes = DateTime.DaysInMonth(Fecha_desde.Year, Fecha_desde.Month)
             ' _MES is 1 only when the range starts on day 1 and ends on the last day of
-            ' Fecha_desde's month. Only the month numbers are compared, not the years. _DIASMES is
-            ' always the length of Fecha_desde's month, e.g. 30 for a 30-day month.
-            If Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = NumerosMes Then
+            ' Fecha_desde's month. _DIASMES is always the length of Fecha_desde's month, e.g. 30 for
+            ' a 30-day month.
+            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = NumerosMes Then
                 compiladorEx.Add("_MES", 1)
             Else
                 compiladorEx.Add("_MES", 0)
