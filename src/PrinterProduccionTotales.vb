@@ -291,10 +291,10 @@ Public Class PrinterProduccionTotales
                 Registro.DetalleFilaBD = 0
                 ' The key value is inserted into the filter unquoted, so the relation field must
                 ' be numeric. The filter stays on the detail table's DefaultView after printing.
-                Detalle.DataViewRef.RowFilter = Maestro.NombreCampoRelacionDetalle & "=" & Maestro.DataTableRef.Rows(cntROW).Item(Maestro.NombreCampoRelacionMaestro).ToString
+                Detalle.DataViewRef.RowFilter = Maestro.NombreCampoRelacionDetalle & "=" & Maestro.DataViewRef(cntROW).Item(Maestro.NombreCampoRelacionMaestro).ToString
                 ' This key identifies the person whose contract hours and prices the subtotal
                 ' formulas use.
-                ID_usuario = Maestro.DataTableRef.Rows(cntROW).Item(Maestro.NombreCampoRelacionMaestro)
+                ID_usuario = Maestro.DataViewRef(cntROW).Item(Maestro.NombreCampoRelacionMaestro)
 
                 'ordenación del Detalle
                 If Detalle.Sort > "" Then
@@ -356,9 +356,9 @@ Public Class PrinterProduccionTotales
                     '   1.- averiguar si existe al menos una columna en Totales y en función del resultado mostrar el registro
 
 
-                    c = printFont.GetHeight(ev.Graphics) * 3
-                    ' Three line heights are kept free before each row so that the row, and a
-                    ' subtotal after it, stay above the footer band.
+                    c = printFont.GetHeight(ev.Graphics) + printFontBold.GetHeight(ev.Graphics) * 3
+                    ' One row height plus three bold line heights are kept free before each row so
+                    ' that the row, and a subtotal after it, stay above the footer band.
                     If (yPos + c > MaxHeight) Then
                         Registro.Seccion = 2
                         Registro.MaestroFilaBD = cntROW
@@ -455,11 +455,12 @@ Public Class PrinterProduccionTotales
                                 Next
                             End If
                         Case 2 'Cada mes
-                            ' Only a row dated on the last day of its month closes that month. The
+                            ' A row dated on the last day of its month, the last row, or a row
+                            ' followed by one of another month closes that month. The
                             ' start date is the 1st, or Fecha_desde if that is later.
                             Dim FechaTempF = CDate(Detalle.DataViewRef(cntROW1)("Fecha"))
                             Dim DiasMes = System.DateTime.DaysInMonth(FechaTempF.Year, FechaTempF.Month)
-                            If FechaTempF.Day = DiasMes Then
+                            If FechaTempF.Day = DiasMes OrElse cntROW1 = Detalle.DataViewRef.Count - 1 OrElse Format(CDate(Detalle.DataViewRef(cntROW1 + 1)("Fecha")), "yyyyMM") <> Format(FechaTempF, "yyyyMM") Then
                                 Dim FechaTempI As Date
                                 If (Fecha_desde < DateSerial(FechaTempF.Year, FechaTempF.Month, 1)) Then
                                     FechaTempI = DateSerial(FechaTempF.Year, FechaTempF.Month, 1)
@@ -628,7 +629,7 @@ Public Class PrinterProduccionTotales
 
             ' _MES is 1 only when the report spans the 1st through the last day of one month. For
             ' example, the 1st to the 30th of a 30-day month gives _MES 1 and _DIASMES 30.
-            If Me.Fecha_desde.Month = Me.Fecha_hasta.Month And Me.Fecha_desde.Day = 1 And Me.Fecha_hasta.Day = diasMes Then
+            If Me.Fecha_desde.Year = Me.Fecha_hasta.Year And Me.Fecha_desde.Month = Me.Fecha_hasta.Month And Me.Fecha_desde.Day = 1 And Me.Fecha_hasta.Day = diasMes Then
                 pc.Add("_MES", 1)
             Else
                 pc.Add("_MES", 0)
