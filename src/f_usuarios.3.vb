@@ -214,6 +214,7 @@ Partial Public Class F_usuarios
             ' the first in name order. Find turns the id into a position in the sorted binding
             ' view. The message shows only when nothing matched.
             For posicion = 0 To CH2DataSet.Tables("Usuarios").Rows.Count - 1
+                If CH2DataSet.Tables("Usuarios").Rows(posicion).RowState = DataRowState.Deleted Then Continue For
                 Dim opcion = UCase(ToolStripComboBox1.Text)
                 Select Case opcion
                     Case "NOMBRE/APELLIDOS"

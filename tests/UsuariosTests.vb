@@ -79,6 +79,11 @@ Public Class UsuariosTests
         Assert.Empty(Buscar(1, "8776"))
         Assert.Equal("Luis", Ficha.NombreTextBox.Text)
         Assert.Equal({"El dato no se encuentra"}, Buscar(1, "zzz"))
+        ' A deleted employee, not yet saved, is passed over.
+        Buscar(0, "garcía")
+        Mensajes(Sub() Ficha.BindingNavigatorDeleteItem.PerformClick(), Respuesta:=DialogResult.Yes)
+        Assert.Empty(Buscar(0, "lópez"))
+        Assert.Equal("Luis", Ficha.NombreTextBox.Text)
         Cerrar(Ficha)
     End Sub
 
