@@ -227,6 +227,7 @@ Partial Class F_usuarios_sistema
         Me.ClaveTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Usuarios_sistemaBindingSource, "clave", True))
         Me.ClaveTextBox.Location = New System.Drawing.Point(107, 90)
         Me.ClaveTextBox.Name = "ClaveTextBox"
+        Me.ClaveTextBox.UseSystemPasswordChar = True
         Me.ClaveTextBox.Size = New System.Drawing.Size(100, 20)
         Me.ClaveTextBox.TabIndex = 6
         '
