@@ -38,10 +38,15 @@ Public Class m_Grupos
 
     Private Sub GruposBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GruposBindingNavigatorSaveItem.Click
         Me.Cursor = Cursors.WaitCursor
-        Me.Validate()
-        Me.GruposBindingSource.EndEdit()
-        Me.GruposTableAdapter.Update(Me.CH2DataSet.Grupos)
-        Me.Cursor = Cursors.Default
+        Try
+            Me.Validate()
+            Me.GruposBindingSource.EndEdit()
+            Me.GruposTableAdapter.Update(Me.CH2DataSet.Grupos)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
