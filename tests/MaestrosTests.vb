@@ -91,7 +91,7 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
-    Public Sub Issue7_CadaFormularioCreaSusControlesSinErrorDeRecursos()
+    Public Sub CadaFormularioCreaSusControlesSinErrorDeRecursos()
         For Each Clase In {GetType(Form1), GetType(F_calendarios), GetType(F_Grupos), GetType(F_categorias), GetType(F_editar_listados), GetType(F_formulas), GetType(F_horarios), GetType(F_tarjetas), GetType(F_usuarios), GetType(F_usuarios_sistema), GetType(m_Grupos)}
             Using Formulario As Form = Activator.CreateInstance(Clase)
                 Assert.NotEmpty(Formulario.Controls)
@@ -100,7 +100,7 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
-    Public Sub Issue4_UnHorarioNuevoTomaSuIdYSeEditaYGuardaOtraVez()
+    Public Sub UnHorarioNuevoTomaSuIdYSeEditaYGuardaOtraVez()
         NuevaCarpeta()
         Dim Formulario = MyProject.Forms.F_horarios
         Formulario.Show()
@@ -202,7 +202,7 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
-    Public Sub Issue5_ProgramacionMultipleEscribeLosDiasAplicadosYSaltaLosDemas()
+    Public Sub ProgramacionMultipleEscribeLosDiasAplicadosYSaltaLosDemas()
         NuevaCarpeta()
         Dim Horario = NuevoHorario()
         Dim Calendarios = NuevoCalendario()
@@ -230,7 +230,7 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
-    Public Sub Issue9_LaTablaDeDiasQueVaALaImpresora()
+    Public Sub LaTablaDeDiasQueVaALaImpresora()
         NuevaCarpeta()
         Dim Horario = NuevoHorario()
         Dim Calendarios = NuevoCalendario()
