@@ -29,10 +29,10 @@ Partial Public Class F_usuarios
 
             If Ok_ Then
 
-                Dim Errores_ As Object = 0
+                Dim Id_Asignacion_ As Object = 0
 
 
-                Ok_ = M_asignaciones.Añadir_Asignacion(My.Settings.CH2ConnectionString, Id_Usuario_, Numero_terminal_, Fecha_Desde_, Errores_)
+                Ok_ = M_asignaciones.Añadir_Asignacion(My.Settings.CH2ConnectionString, Id_Usuario_, Numero_terminal_, Fecha_Desde_, Id_Asignacion_)
 
                 ' When the add returns False, nothing is reloaded and no message is shown.
                 If Ok_ Then
