@@ -1,6 +1,6 @@
 Public Class F_calendarios
 
-    Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub F_calendarios_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Pending text edits are pushed into the DataSet first so HasChanges can see them.
         Me.Validate()
         CalendariosBindingSource.EndEdit()
@@ -25,7 +25,7 @@ Public Class F_calendarios
 
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_calendarios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both range pickers start at today, so the first filter shows a single day.
         Calendario_desde.Value = Now()
         Calendario_hasta.Value = Now()

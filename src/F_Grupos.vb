@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Public Class F_Grupos
-    Private Sub m_Grupos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub F_Grupos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Commit the control value and the row being edited first, or HasChanges misses an edit
         ' still in progress.
         Me.Validate()
@@ -25,7 +25,7 @@ Public Class F_Grupos
         Dispose()
 
     End Sub
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_Grupos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CalendariosTableAdapter.Fill(Me.CH2DataSet.Calendarios)
         Me.GruposTableAdapter.Fill(Me.CH2DataSet.Grupos)
 

@@ -7,7 +7,7 @@ Public Class F_editar_listados
     Public Lista As New DataTable
     Dim Modificado As Boolean = False
 
-    Private Sub F_resultados_printer_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub F_editar_listados_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         If Modificado Then
             If MsgBox("Los datos han sido modificados, ¿desea grabar los cambios?", vbQuestion + vbYesNo) = vbYes Then
@@ -27,7 +27,7 @@ Public Class F_editar_listados
     End Sub
 
 
-    Private Sub F_resultados_printer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_editar_listados_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Palabras_reservadas_cierreTableAdapter.Fill(Me.CH2DataSet.Palabras_reservadas_cierre)
         ' Sorting applies only to the bound reserved-word list.

@@ -2,7 +2,7 @@ Public Class F_formulas
 
     Dim B_registro_validado As Boolean = False
 
-    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub F_formulas_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' This pushes pending control edits into the row, or GetChanges would miss the last edit.
         Me.Validate()
         Me.FormulasBindingSource.EndEdit()
@@ -26,7 +26,7 @@ Public Class F_formulas
         Me.Dispose()
     End Sub
 
-    Private Sub Form6_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_formulas_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Palabras_reservadasTableAdapter.Fill(Me.CH2DataSet.Palabras_reservadas)
         Me.PalabrasreservadasBindingSource.Sort = "Nombre"
         Me.Tipo_formulasTableAdapter.Fill(Me.CH2DataSet.Tipo_formulas)

@@ -30,7 +30,7 @@ Public Class F_horarios
         Me.Dispose()
     End Sub
 
-    Private Sub Form4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_horarios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The lookup tables are filled before Horarios. Filling Horarios raises CurrentChanged and
         ' binds both combo boxes, and their SelectedValue can only match a code already loaded.
         Me.Tipo_horariolibreTableAdapter.Fill(Me.CH2DataSet.Tipo_horariolibre)

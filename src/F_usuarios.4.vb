@@ -340,7 +340,7 @@ Partial Public Class F_usuarios
 
     End Sub
 
-    Private Sub Form2_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
+    Private Sub F_usuarios_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
 
     End Sub
 

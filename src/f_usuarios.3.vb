@@ -73,7 +73,7 @@ Partial Public Class F_usuarios
 
     End Sub
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub F_usuarios_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         My.Settings.F_calendario_desde = fecha_calendario_desde.Value
         My.Settings.F_calendario_hasta = fecha_calendario_hasta.Value
         My.Settings.F_marcajes_desde = Fecha_marcajes_desde.Value
@@ -128,7 +128,7 @@ Partial Public Class F_usuarios
 
 
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub F_usuarios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.CategoriasTableAdapter.Fill(Me.CH2DataSet.Categorias)
         ' Hands the binding context on to the record fields and the tabs, which InitializeComponent

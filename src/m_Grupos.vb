@@ -27,7 +27,7 @@ Public Class m_Grupos
         Me.Dispose()
     End Sub
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub m_Grupos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Calendars are loaded before groups so the calendar column can show each group's
         ' id_calendario as a name.
         Me.CalendariosTableAdapter.Fill(Me.CH2DataSet.Calendarios)
