@@ -12,9 +12,7 @@ Partial Public Class F_usuarios
         ' second add. It is re-enabled on every path, including the No answer.
         Button3.Enabled = False
 
-        Dim FF_ = New String() {"¿Desea añadir la asignación de la tarjeta ", NumericUpDown1.Value.ToString, " a partir de la fecha ", Format(DateTimePicker1.Value.Date, "dd/MM/yy"), " al usuario actual?"}
-
-        If MsgBox(String.Concat(FF_), vbYesNo + vbQuestion) = vbYes Then
+        If MsgBox(String.Concat("¿Desea añadir la asignación de la tarjeta ", NumericUpDown1.Value.ToString, " a partir de la fecha ", Format(DateTimePicker1.Value.Date, "dd/MM/yy"), " al usuario actual?"), vbYesNo + vbQuestion) = vbYes Then
 
             Dim Id_Usuario_ = Fila_actual.Item("id")
             ' Convert.ToInt32 rounds a fractional Decimal to the nearest even integer, for example
