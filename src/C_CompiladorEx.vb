@@ -177,7 +177,7 @@ Public Class C_CompiladorEx
                             Return MUL
                         ElseIf c = "/" Then
                             ConstruyeToken(c)
-                            e = ABRE
+                            e = 11
                         ElseIf c = "%" Then         ' symbol: %
                             ConstruyeToken(c)
                             TokenGuardado = MODU
@@ -212,14 +212,14 @@ Public Class C_CompiladorEx
                             Return DOSPUNTOS
                         ElseIf c = "<" Then         ' symbol: <
                             ConstruyeToken(c)
-                            e = MENORIGUAL
+                            e = 20
                         ElseIf c = "=" Then         ' symbol: =
                             ConstruyeToken(c)
                             TokenGuardado = IGUAL
                             Return IGUAL
                         ElseIf c = ">" Then         ' symbol: >
                             ConstruyeToken(c)
-                            e = DISTINTO
+                            e = 21
                         ElseIf c = "$" Then
                             ConstruyeToken(c)
                             TokenGuardado = FIN
@@ -347,7 +347,7 @@ Public Class C_CompiladorEx
                         If c = "*" Then
                             anidamientos = 1
                             VaciaToken()
-                            e = CIERRA
+                            e = 12
                         Else
                             DevuelveCaracter(c)
                             TokenGuardado = DIV
@@ -358,9 +358,9 @@ Public Class C_CompiladorEx
                     ' even while the comment is still open.
                     Case 12
                         If c = "*" Then
-                            e = COMA
+                            e = 13
                         ElseIf c = "/" Then
-                            e = INTERROGANTE
+                            e = 14
                         ElseIf c = "$" Then
                             ConstruyeToken(c)
                             TokenGuardado = FIN
@@ -372,20 +372,20 @@ Public Class C_CompiladorEx
                             If anidamientos = 0 Then
                                 e = 0
                             Else
-                                e = CIERRA
+                                e = 12
                             End If
                         Else
                             DevuelveCaracter(c)
-                            e = CIERRA
+                            e = 12
                         End If
 
                     Case 14
                         If c = "*" Then
                             anidamientos = anidamientos + 1
-                            e = CIERRA
+                            e = 12
                         Else
                             DevuelveCaracter(c)
-                            e = CIERRA
+                            e = 12
                         End If
 
                     Case 20
