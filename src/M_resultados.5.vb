@@ -328,7 +328,7 @@ Partial Module M_resultados
 
     End Function
 
-    Private Function MesCompleto(ByVal FechaDesde As DateTime, ByVal FechaHasta As DateTime) As Boolean
+    Public Function MesCompleto(ByVal FechaDesde As DateTime, ByVal FechaHasta As DateTime) As Boolean
         Dim nDias As Integer
         nDias = DateTime.DaysInMonth(FechaDesde.Year, FechaDesde.Month)
         ' This is true only for the 1st through the last day of FechaDesde's month.

@@ -565,7 +565,7 @@ Public Class Printer2n
             DiasMes = DateTime.DaysInMonth(Fecha_desde.Year, Fecha_desde.Month)
             ' _MES is 1 only when the report range is one full calendar month. For example, day 1
             ' to day 30 of a 30-day month gives 1, and day 2 to day 30 gives 0.
-            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = DiasMes Then
+            If M_resultados.MesCompleto(Fecha_desde, Fecha_hasta) Then
                 ArbolX.Add("_MES", 1)
             Else
                 ArbolX.Add("_MES", 0)

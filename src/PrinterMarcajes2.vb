@@ -816,7 +816,7 @@ Public Class PrinterMarcajes2
             'Añadimos el numero de dias del mes (tricky)
             Dim ndias As Integer = Date.DaysInMonth(Fecha_desde.Year, Fecha_desde.Month)
             'añadimos un booleano que hemos pasado por todos los dias existentes en un mes
-            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = ndias Then
+            If M_resultados.MesCompleto(Fecha_desde, Fecha_hasta) Then
                 ' _MES is 1 only when the report range runs from day 1 to the last day of the same
                 ' month. Like the contract hours, it describes the report range, not the
                 ' subtotal's dates.

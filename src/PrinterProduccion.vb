@@ -790,7 +790,7 @@ Public Class PrinterProduccion
             ' _MES is 1 only when the range starts on day 1 and ends on the last day of
             ' Fecha_desde's month. _DIASMES is always the length of Fecha_desde's month, e.g. 30 for
             ' a 30-day month.
-            If Fecha_desde.Year = Fecha_hasta.Year And Fecha_desde.Month = Fecha_hasta.Month And Fecha_desde.Day = 1 And Fecha_hasta.Day = NumerosMes Then
+            If M_resultados.MesCompleto(Fecha_desde, Fecha_hasta) Then
                 compiladorEx.Add("_MES", 1)
             Else
                 compiladorEx.Add("_MES", 0)

@@ -629,7 +629,7 @@ Public Class PrinterProduccionTotales
 
             ' _MES is 1 only when the report spans the 1st through the last day of one month. For
             ' example, the 1st to the 30th of a 30-day month gives _MES 1 and _DIASMES 30.
-            If Me.Fecha_desde.Year = Me.Fecha_hasta.Year And Me.Fecha_desde.Month = Me.Fecha_hasta.Month And Me.Fecha_desde.Day = 1 And Me.Fecha_hasta.Day = diasMes Then
+            If M_resultados.MesCompleto(Me.Fecha_desde, Me.Fecha_hasta) Then
                 pc.Add("_MES", 1)
             Else
                 pc.Add("_MES", 0)
